@@ -1794,9 +1794,9 @@ Partial Public Class frmCU
             ' From here the DC fields go back to one control per value, with no month decoding.
             cmbDC001051.SelectedValue = DC001051
             txtDC001052.Text = DC001052
-            txtDC001053.Text = DC001052
-            txtDC001054.Text = DC001052
-            txtDC001055.Value = DC001052                'doppia
+            txtDC001053.Text = DC001053
+            txtDC001054.Text = DC001054
+            txtDC001055.Value = DC001055                'doppia
             txtDC001056.Text = DC001056
             txtDC001057.Text = DC001057
             txtDC001058.Text = DC001058

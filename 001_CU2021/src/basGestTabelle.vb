@@ -1,0 +1,41 @@
+''' <summary>Moves a payee's quadro G, H and L modules between frmModello's DataSets and the field variables.</summary>
+Module basGestTabelle
+
+    ''' <summary>
+    ''' Fills the field variables of each quadro asked for from that payee's module; the variables
+    ''' of a module that has no rows yet start empty.
+    ''' </summary>
+    Public Sub RiempiDatiHGL(ByVal Progressivo As Long, ByVal bH As Boolean, ByVal ModuloH As Integer, ByVal bG As Boolean, ByVal ModuloG As Integer, ByVal bL As Boolean, ByVal ModuloL As Integer)
+        If bH Then LeggiCampi(frmModello.dsH.Tables("H"), Progressivo, ModuloH)
+        If bG Then
+            LeggiCampi(frmModello.dsG1.Tables("G1"), Progressivo, ModuloG)
+            LeggiCampi(frmModello.dsG2.Tables("G2"), Progressivo, ModuloG)
+            LeggiCampi(frmModello.dsG3.Tables("G3"), Progressivo, ModuloG)
+        End If
+        If bL Then LeggiCampi(frmModello.dsL.Tables("L"), Progressivo, ModuloL)
+    End Sub
+
+    Private Sub LeggiCampi(ByVal Tabella As DataTable, ByVal Progressivo As Long, ByVal Modulo As Integer)
+        Dim Righe() As DataRow = Tabella.Select("PROGRESSIVO=" & Progressivo & " AND MODULO=" & Modulo)
+        For Each Colonna As DataColumn In Tabella.Columns
+            Dim Campo As Reflection.FieldInfo = GetType(basModulo).GetField(Colonna.ColumnName, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.IgnoreCase)
+            If Campo Is Nothing Then Continue For
+            If Righe.Length > 0 Then
+                Campo.SetValue(Nothing, Convert.ChangeType(Righe(0)(Colonna), Campo.FieldType))
+            ElseIf Campo.FieldType Is GetType(String) Then
+                Campo.SetValue(Nothing, "")
+            Else
+                Campo.SetValue(Nothing, Activator.CreateInstance(Campo.FieldType))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Copies each field variable into the column of the same name of a module row.</summary>
+    Public Sub ScriviCampi(ByVal Riga As DataRow)
+        For Each Colonna As DataColumn In Riga.Table.Columns
+            Dim Campo As Reflection.FieldInfo = GetType(basModulo).GetField(Colonna.ColumnName, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.IgnoreCase)
+            If Campo IsNot Nothing Then Riga(Colonna) = Campo.GetValue(Nothing)
+        Next
+    End Sub
+
+End Module
