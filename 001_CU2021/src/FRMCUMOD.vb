@@ -248,7 +248,7 @@ seguente:
             Exit Sub
         End If
     End Sub
-    Private Sub txtComune_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCOMUNENASCITA.LostFocus, txtCOMUNE2021.LostFocus, txtCOMUNE2020.LostFocus, txtLB001006.LostFocus, txtLB001106.LostFocus, txtLB001206.LostFocus, txtLB001406.LostFocus
+    Private Sub txtComune_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCOMUNENASCITA.LostFocus, txtCOMUNE2021.LostFocus, txtCOMUNE2020.LostFocus, txtLB001006.LostFocus, txtLB001106.LostFocus, txtLB001206.LostFocus, txtLB001306.LostFocus, txtLB001406.LostFocus
         'Gestisce la perdita del focus dei campi comune
         On Error GoTo seguente
         Dim ogg As EditBox = sender

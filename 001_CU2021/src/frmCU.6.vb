@@ -9,6 +9,7 @@ Partial Public Class frmCU
         ''cancello l'eventuale presenza dei dati precedenti 
         Call frmModello.EliminaRecordG1(ProgressivoCU, Me.udNModuliG.Value)
         Call frmModello.EliminaRecordG2(ProgressivoCU, Me.udNModuliG.Value)
+        Call frmModello.EliminaRecordG3(ProgressivoCU, Me.udNModuliG.Value)
 
         Dim dv As New BindingSource
         dv.DataSource = frmModello.dsG1
@@ -36,6 +37,11 @@ Partial Public Class frmCU
             r1.BeginEdit()
             r1!MODULO = j + 1
             r1.EndEdit()
+        Next
+        dv1.DataSource = frmModello.dsG3
+        dv1.DataMember = "G3"
+        For j As Integer = 0 To dv1.Count - 1
+            CType(dv1(j), DataRowView)!MODULO = j + 1
         Next
 
         ' The selector never drops below 1, even when the last page is deleted; otherwise it moves

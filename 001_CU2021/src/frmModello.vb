@@ -88,6 +88,11 @@ errore:
         Dim Costruttore As New SqliteCommandBuilder(Adattatore)
         Dim Dati As New DataSet
         Adattatore.Fill(Dati, Tabella)
+        For Each Colonna As DataColumn In Dati.Tables(Tabella).Columns
+            Colonna.DefaultValue = If(Colonna.DataType Is GetType(String), "", Activator.CreateInstance(Colonna.DataType))
+        Next
+        Dati.Tables(Tabella).Columns("ID").DefaultValue = CLng(Val(My.Settings.ID))
+        Dati.Tables(Tabella).Columns("CodiceAz").DefaultValue = My.Settings.CodiceAz
         Adattatori(Tabella) = Adattatore
         Return Dati
     End Function
@@ -145,18 +150,9 @@ errore:
         Next
     End Sub
 
-    ''' <summary>A new row of the declaration with no NULLs: ID, CodiceAz, PROGRESSIVO and defaults.</summary>
+    ''' <summary>A new row of the payee: the columns' defaults give ID, CodiceAz and no NULLs.</summary>
     Private Function NuovaRiga(ByVal Tabella As DataTable, ByVal Progressivo As Long) As DataRow
         Dim Riga As DataRow = Tabella.NewRow
-        For Each Colonna As DataColumn In Tabella.Columns
-            If Colonna.DataType Is GetType(String) Then
-                Riga(Colonna) = ""
-            Else
-                Riga(Colonna) = Activator.CreateInstance(Colonna.DataType)
-            End If
-        Next
-        Riga("ID") = CLng(Val(My.Settings.ID))
-        Riga("CodiceAz") = My.Settings.CodiceAz
         Riga("PROGRESSIVO") = Progressivo
         Return Riga
     End Function
