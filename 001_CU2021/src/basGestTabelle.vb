@@ -30,11 +30,14 @@ Module basGestTabelle
         Next
     End Sub
 
-    ''' <summary>Copies each field variable into the column of the same name of a module row.</summary>
+    ''' <summary>
+    ''' Copies each field variable into the column of the same name of a module row; a text never
+    ''' set leaves the column's default.
+    ''' </summary>
     Public Sub ScriviCampi(ByVal Riga As DataRow)
         For Each Colonna As DataColumn In Riga.Table.Columns
             Dim Campo As Reflection.FieldInfo = GetType(basModulo).GetField(Colonna.ColumnName, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.IgnoreCase)
-            If Campo IsNot Nothing Then Riga(Colonna) = Campo.GetValue(Nothing)
+            If Campo IsNot Nothing AndAlso Campo.GetValue(Nothing) IsNot Nothing Then Riga(Colonna) = Campo.GetValue(Nothing)
         Next
     End Sub
 

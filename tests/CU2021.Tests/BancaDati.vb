@@ -13,17 +13,10 @@ Public Class BancaDati
 
     ''' <summary>Runs a statement whose values are the parameters @p0, @p1, ...</summary>
     Public Sub Esegui(ByVal Sql As String, ParamArray Valori() As Object)
-        Using Connessione As New SqliteConnection(StringaConnessione)
-            Connessione.Open()
-            Using Comando As New SqliteCommand(Sql, Connessione)
-                For i As Integer = 0 To Valori.Length - 1
-                    Comando.Parameters.AddWithValue("@p" & i, Valori(i))
-                Next
-                Comando.ExecuteNonQuery()
-            End Using
-        End Using
+        Leggi(Sql, Valori)
     End Sub
 
+    ''' <summary>Runs a statement with parameters @p0, @p1, ... and gives its first value.</summary>
     Public Function Leggi(ByVal Sql As String, ParamArray Valori() As Object) As Object
         Using Connessione As New SqliteConnection(StringaConnessione)
             Connessione.Open()

@@ -4,29 +4,7 @@ Imports CU2021.My
 ''' <summary>The program's jobs from its main window, as a user drives them.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class ProgrammaTests
-    Private Db As BancaDati
-    Private Utente As Pilota
-    Private Finestra As frmModello
-
-    <SetUp>
-    Public Sub Prepara()
-        ZallaFenGestioneErrore.RispostaAutomatica = "S"
-        ZallaFenGestioneErrore.UltimoErrore = ""
-        Db = New BancaDati
-        MySettings.Default.StringaConnessione = Db.StringaConnessione
-        MySettings.Default.TipoModello = "0"
-        Utente = New Pilota
-        MyProject.Forms.frmModello = Nothing
-        Finestra = MyProject.Forms.frmModello
-        Finestra.Show()
-    End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        Utente.Dispose()
-        MyProject.Forms.frmModello = Nothing
-        Assert.AreEqual("", ZallaFenGestioneErrore.UltimoErrore)
-    End Sub
+    Inherits FinestraPrincipaleTest
 
     ''' <summary>Opens frmCU on a new payee (or the first listed), runs Azione on it and waits until it closes.</summary>
     Private Sub Scheda(ByVal Azione As Action(Of frmCU), Optional ByVal Esistente As Boolean = False)
