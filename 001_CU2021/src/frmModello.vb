@@ -217,7 +217,8 @@ errore:
 
     ''' <summary>
     ''' Asks the order (and group) of the print, then prints the declaration with the model of the
-    ''' command to one PDF on the Desktop. A cancelled dialog prints nothing.
+    ''' command to one PDF on the Desktop. A cancelled dialog prints nothing. A relative templates
+    ''' folder is taken from the program's folder.
     ''' </summary>
     Private Sub cmdStampa_Click(sender As Object, e As EventArgs) Handles cmdStampaOrdinario.Click, cmdStampaSintetico.Click
         On Error GoTo errore
@@ -229,10 +230,10 @@ errore:
         Dim Modelli As String
         If sender Is cmdStampaOrdinario Then
             Stampa = New DllStampaModello.clsStampaModelloOrdinario
-            Modelli = My.Settings.CartellaModelliOrdinario
+            Modelli = IO.Path.Combine(Application.StartupPath, My.Settings.CartellaModelliOrdinario)
         Else
             Stampa = New DllStampaModello.clsStampaModelloSintetico
-            Modelli = My.Settings.CartellaModelliSintetico
+            Modelli = IO.Path.Combine(Application.StartupPath, My.Settings.CartellaModelliSintetico)
         End If
         If Stampa.IniziaStampa(Modelli, lblID.Text, My.Settings.StringaConnessione, My.Settings.CodiceAz, 0, CampoDOrdinamentoStampa, CampoOrdinamentoDaStampare) Then
             Stampa.StampaDefinitivamente()
