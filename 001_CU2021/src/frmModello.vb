@@ -27,11 +27,12 @@ Public Class frmModello
 
     Public Sub New()
         Text = "Certificazione Unica 2021"
-        ClientSize = New Size(720, 420)
+        ClientSize = New Size(900, 760)
+        StartPosition = FormStartPosition.CenterScreen
         Dim lblDichiarazione As New Label With {.Text = "Dichiarazione n.", .Location = New Point(12, 15), .AutoSize = True}
         lblID.Location = New Point(110, 15)
         lblID.AutoSize = True
-        lstPercipienti.SetBounds(12, 40, 696, 320)
+        lstPercipienti.SetBounds(12, 40, 876, 660)
         lstPercipienti.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
         lstPercipienti.View = View.Details
         lstPercipienti.FullRowSelect = True
@@ -46,7 +47,7 @@ Public Class frmModello
         cmdStampaSintetico.Text = "Stampa modello sintetico"
         Dim Sinistra As Integer = 12
         For Each Comando As Button In {cmdNuovo, cmdModifica, cmdStampaOrdinario, cmdStampaSintetico}
-            Comando.SetBounds(Sinistra, 375, 165, 30)
+            Comando.SetBounds(Sinistra, 715, 165, 30)
             Comando.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
             Sinistra += 177
         Next
