@@ -3,7 +3,7 @@ Module basGestTabelle
 
     ''' <summary>
     ''' Fills the field variables of each quadro asked for from that payee's module; the variables
-    ''' of a module that has no rows yet start empty.
+    ''' of a module that has no rows yet take the columns' defaults (empty).
     ''' </summary>
     Public Sub RiempiDatiHGL(ByVal Progressivo As Long, ByVal bH As Boolean, ByVal ModuloH As Integer, ByVal bG As Boolean, ByVal ModuloG As Integer, ByVal bL As Boolean, ByVal ModuloL As Integer)
         If bH Then LeggiCampi(frmModello.dsH.Tables("H"), Progressivo, ModuloH)
@@ -18,17 +18,17 @@ Module basGestTabelle
     Private Sub LeggiCampi(ByVal Tabella As DataTable, ByVal Progressivo As Long, ByVal Modulo As Integer)
         Dim Righe() As DataRow = Tabella.Select("PROGRESSIVO=" & Progressivo & " AND MODULO=" & Modulo)
         For Each Colonna As DataColumn In Tabella.Columns
-            Dim Campo As Reflection.FieldInfo = GetType(basModulo).GetField(Colonna.ColumnName, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.IgnoreCase)
+            Dim Campo As Reflection.FieldInfo = Variabile(Colonna.ColumnName)
             If Campo Is Nothing Then Continue For
-            If Righe.Length > 0 Then
-                Campo.SetValue(Nothing, Convert.ChangeType(Righe(0)(Colonna), Campo.FieldType))
-            ElseIf Campo.FieldType Is GetType(String) Then
-                Campo.SetValue(Nothing, "")
-            Else
-                Campo.SetValue(Nothing, Activator.CreateInstance(Campo.FieldType))
-            End If
+            Dim Valore As Object = If(Righe.Length > 0, Righe(0)(Colonna), Colonna.DefaultValue)
+            Campo.SetValue(Nothing, Convert.ChangeType(Valore, Campo.FieldType))
         Next
     End Sub
+
+    ''' <summary>The field variable of basModulo named as a column, or Nothing.</summary>
+    Private Function Variabile(ByVal Nome As String) As Reflection.FieldInfo
+        Return GetType(basModulo).GetField(Nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.IgnoreCase)
+    End Function
 
     ''' <summary>
     ''' Copies each field variable into the column of the same name of a module row; a text never
@@ -36,7 +36,7 @@ Module basGestTabelle
     ''' </summary>
     Public Sub ScriviCampi(ByVal Riga As DataRow)
         For Each Colonna As DataColumn In Riga.Table.Columns
-            Dim Campo As Reflection.FieldInfo = GetType(basModulo).GetField(Colonna.ColumnName, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.IgnoreCase)
+            Dim Campo As Reflection.FieldInfo = Variabile(Colonna.ColumnName)
             If Campo IsNot Nothing AndAlso Campo.GetValue(Nothing) IsNot Nothing Then Riga(Colonna) = Campo.GetValue(Nothing)
         Next
     End Sub

@@ -167,7 +167,7 @@ errore:
         Dim TabellaD As DataTable = dsD.Tables("D")
         Dim Righe() As DataRow = TabellaD.Select("PROGRESSIVO=" & Progressivo)
         Dim Riga As DataRow
-        If Progressivo = 0 Or Righe.Length = 0 Then
+        If Righe.Length = 0 Then
             If Progressivo = 0 Then Progressivo = ProgressivoLibero()
             Riga = NuovaRiga(TabellaD, Progressivo)
             TabellaD.Rows.Add(Riga)

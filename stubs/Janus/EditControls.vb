@@ -98,7 +98,6 @@ Namespace Janus.Windows.EditControls
         Inherits ComboBox
 
         Private mItems As UIComboBoxItemCollection
-        Private mComboStyle As ComboStyle
 
         Public Sub New()
             mItems = New UIComboBoxItemCollection(MyBase.Items)
@@ -108,14 +107,6 @@ Namespace Janus.Windows.EditControls
         Public Property VisualStyle As Janus.Windows.UI.VisualStyle
 
         Public Property ComboStyle As ComboStyle
-            Get
-                Return mComboStyle
-            End Get
-            Set(value As ComboStyle)
-                mComboStyle = value
-                DropDownStyle = ComboBoxStyle.DropDownList
-            End Set
-        End Property
 
         Public Shadows ReadOnly Property Items As UIComboBoxItemCollection
             Get
