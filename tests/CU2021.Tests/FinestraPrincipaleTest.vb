@@ -16,8 +16,8 @@ Public MustInherit Class FinestraPrincipaleTest
         ZallaFenGestioneErrore.RispostaAutomatica = "S"
         ZallaFenGestioneErrore.UltimoErrore = ""
         Db = New BancaDati
-        MySettings.Default.StringaConnessione = Db.StringaConnessione
-        MySettings.Default.TipoModello = "0"
+        MySettings.Default("StringaConnessione") = Db.StringaConnessione
+        MySettings.Default("TipoModello") = "0"
         Dati()
         Utente = New Pilota
         MyProject.Forms.frmModello = Nothing

@@ -192,7 +192,7 @@ Public Class ProgrammaTests
 
     <Test>
     Public Sub J10_RegoleDellaScheda()
-        MySettings.Default.TipoModello = "1"
+        MySettings.Default("TipoModello") = "1"
         SaveSetting("CU2021", "Run", "CUAperta", "1")
         Scheda(Sub(f)
                    Assert.IsTrue(f.grpTIPOINVIO.Visible)

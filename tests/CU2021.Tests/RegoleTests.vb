@@ -29,7 +29,7 @@ Public Class RegoleTests
     <Test>
     Public Sub UnModuloScrittoERilettoRestituisceICampi()
         Dim Db As New BancaDati
-        MySettings.Default.StringaConnessione = Db.StringaConnessione
+        MySettings.Default("StringaConnessione") = Db.StringaConnessione
         MyProject.Forms.frmModello = Nothing
         Dim Finestra As frmModello = MyProject.Forms.frmModello
         Finestra.Show()

@@ -11,8 +11,8 @@ Public Class StampaDalProgrammaTests
         Db.Percipiente(1, "VRDGPP80A01F205Q", "VERDI", "GIUSEPPE", "B")
         Db.Percipiente(2, "BNCLRA01A41H501M", "BIANCHI", "LAURA", "A")
         Db.Percipiente(3, "NREFNC75C12L219K", "NERI", "FRANCO", "B")
-        MySettings.Default.CartellaModelliOrdinario = Path.Combine(TestContext.CurrentContext.TestDirectory, "Modelli", "Ordinario")
-        MySettings.Default.CartellaModelliSintetico = Path.Combine(TestContext.CurrentContext.TestDirectory, "Modelli", "Sintetico")
+        MySettings.Default("CartellaModelliOrdinario") = Path.Combine(TestContext.CurrentContext.TestDirectory, "Modelli", "Ordinario")
+        MySettings.Default("CartellaModelliSintetico") = Path.Combine(TestContext.CurrentContext.TestDirectory, "Modelli", "Sintetico")
         Directory.CreateDirectory(Scrivania)
         For Each Vecchio As String In Directory.GetFiles(Scrivania, "Modello_CU_2021*.pdf")
             File.Delete(Vecchio)
@@ -69,7 +69,7 @@ Public Class StampaDalProgrammaTests
 
     <Test>
     Public Sub J14_ConUnModelloMancanteLaStampaLoDiceENonScriveNulla()
-        MySettings.Default.CartellaModelliOrdinario = Db.Cartella
+        MySettings.Default("CartellaModelliOrdinario") = Db.Cartella
         Utente.Quando(Of frmFitroStampa)(Sub(f) f.cmdOK.PerformClick())
         Finestra.cmdStampaOrdinario.PerformClick()
         Utente.Verifica()

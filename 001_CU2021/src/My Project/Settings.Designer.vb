@@ -16,64 +16,46 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Data Source=CU2021.db;Version=3;")> _
-        Public Property StringaConnessione() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Data Source=CU2021.db;Version=3;")> _
+        Public ReadOnly Property StringaConnessione() As String
             Get
                 Return CType(Me("StringaConnessione"), String)
             End Get
-            Set(ByVal value As String)
-                Me("StringaConnessione") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")> _
-        Public Property CodiceAz() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")> _
+        Public ReadOnly Property CodiceAz() As String
             Get
                 Return CType(Me("CodiceAz"), String)
             End Get
-            Set(ByVal value As String)
-                Me("CodiceAz") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")> _
-        Public Property ID() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("1")> _
+        Public ReadOnly Property ID() As String
             Get
                 Return CType(Me("ID"), String)
             End Get
-            Set(ByVal value As String)
-                Me("ID") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0")> _
-        Public Property TipoModello() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0")> _
+        Public ReadOnly Property TipoModello() As String
             Get
                 Return CType(Me("TipoModello"), String)
             End Get
-            Set(ByVal value As String)
-                Me("TipoModello") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Modelli\Ordinario")> _
-        Public Property CartellaModelliOrdinario() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Modelli\Ordinario")> _
+        Public ReadOnly Property CartellaModelliOrdinario() As String
             Get
                 Return CType(Me("CartellaModelliOrdinario"), String)
             End Get
-            Set(ByVal value As String)
-                Me("CartellaModelliOrdinario") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Modelli\Sintetico")> _
-        Public Property CartellaModelliSintetico() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Modelli\Sintetico")> _
+        Public ReadOnly Property CartellaModelliSintetico() As String
             Get
                 Return CType(Me("CartellaModelliSintetico"), String)
             End Get
-            Set(ByVal value As String)
-                Me("CartellaModelliSintetico") = value
-            End Set
         End Property
     End Class
 End Namespace
