@@ -5,7 +5,7 @@ cd "$(dirname "$0")/.."
 dotnet build CU2021.sln -nologo -v q
 mkdir -p "$HOME/Desktop"
 set +e
-MONO_IOMAP=all TEMP=/tmp xvfb-run -a mono "$HOME/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
+LANG=it_IT.UTF-8 MONO_IOMAP=all TEMP=/tmp xvfb-run -a mono "$HOME/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
   tests/CU2021.Tests/bin/Debug/net48/CU2021.Tests.dll --work=tests/CU2021.Tests/bin "$@"
 esito=$?
 set -e

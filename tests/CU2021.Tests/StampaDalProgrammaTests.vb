@@ -56,6 +56,23 @@ Public Class StampaDalProgrammaTests
     End Sub
 
     <Test>
+    Public Sub J12_LaDataDiNascitaInseritaSiStampaGiornoMeseAnno()
+        Utente.Quando(Of frmCU)(Sub(f)
+                                    f.txtCF.Text = "VRDLGU75C15F205O"
+                                    Pilota.Solleva(f.txtCF, "LostFocus")
+                                    f.txtCOGNOME.Text = "VERDI"
+                                    f.txtNOME.Text = "LUIGI"
+                                    f.cmdOK.PerformClick()
+                                End Sub)
+        Finestra.cmdNuovo.PerformClick()
+        Utente.Verifica()
+        Utente.Quando(Of frmFitroStampa)(Sub(f) f.cmdOK.PerformClick())
+        Finestra.cmdStampaOrdinario.PerformClick()
+        Utente.Verifica()
+        StringAssert.IsMatch("\b15\s+03\s+1975\b", Stampato("Modello_CU_2021.pdf"))
+    End Sub
+
+    <Test>
     Public Sub J13_SinteticoPerCodiceFiscaleInUnaCopiaNumerata()
         For Volta As Integer = 1 To 2
             Utente.Quando(Of frmFitroStampa)(Sub(f) f.cmdOK.PerformClick())
