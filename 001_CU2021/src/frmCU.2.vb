@@ -153,7 +153,7 @@ Partial Public Class frmCU
             If Trim(txtPRNASCITA.Text) = "" Then
                 If MsgBox("Campo 7 - Provincia di nascita obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                     tabCertificazione.TabPages.Item("tabPercipiente").Selected = True
-                    txtCOMUNENASCITA.Focus()
+                    txtPRNASCITA.Focus()
                     ControllaDati = False
                     Exit Function
                 Else
@@ -164,8 +164,8 @@ Partial Public Class frmCU
         End If
 
         If txtDB001021.Value <> 0 Then
-            If Not (cmbCATECORIEPARTICOLARI.SelectedValue <> "Z") Then
-                If Not (cmbCATECORIEPARTICOLARI.SelectedValue <> "Z1") Then
+            If cmbCATECORIEPARTICOLARI.SelectedValue <> "Z" Then
+                If cmbCATECORIEPARTICOLARI.SelectedValue <> "Z1" Then
                     If Trim(txtCOMUNE2020.Text) = "" Then
                         If MsgBox("Campo 20 - Comune obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                             tabCertificazione.TabPages.Item("tabPercipiente").Selected = True
@@ -836,7 +836,7 @@ Partial Public Class frmCU
                 If MsgBox("Il campo 333 non può essere superiore al campo 326 + 327. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                     tabCertificazione.TabPages.Item("tabG").Selected = True
                     UiTabPageG.TabPages("UiTabPageG3").Selected = True
-                    txtDB001331.Focus()
+                    txtDB001333.Focus()
                     ControllaDati = False
                     Exit Function
                 Else
@@ -892,7 +892,7 @@ Partial Public Class frmCU
                 If MsgBox("Il campo 366 non può essere superiore a 1.200. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                     tabCertificazione.TabPages.Item("tabG").Selected = True
                     UiTabPageG.TabPages("UiTabPageG4").Selected = True
-                    txtDB001367.Focus()
+                    txtDB001366.Focus()
                     ControllaDati = False
                     Exit Function
                 Else
@@ -1309,7 +1309,7 @@ Partial Public Class frmCU
                 If MsgBox("Il campo 488 non può essere maggiore del campo 487. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                     tabCertificazione.TabPages.Item("tabG").Selected = True
                     UiTabPageG.TabPages("UiTabPageG6").Selected = True
-                    txtDB001483.Focus()
+                    txtDB001488.Focus()
                     ControllaDati = False
                     Exit Function
                 Else
@@ -1389,7 +1389,7 @@ Partial Public Class frmCU
                     If MsgBox("Il campo 519 deve essere minore del 2020. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                         tabCertificazione.TabPages.Item("tabG").Selected = True
                         UiTabPageG.TabPages("UiTabPageG7").Selected = True
-                        txtDB001501.Focus()
+                        txtDB001519.Focus()
                         ControllaDati = False
                         Exit Function
                     Else
@@ -1630,24 +1630,23 @@ Partial Public Class frmCU
                     Else
                         DatoAnomaloDettagli = True
                     End If
-                Else
-                    If Trim(txtDB601004.Text) <> "" Then
-                        If Not (chkDB601001.Checked) Then
-                            If MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
-                                tabCertificazione.TabPages.Item("tabG").Selected = True
-                                UiTabPageG.TabPages("UiTabPageG9").Selected = True
-                                chkDB601001.Focus()
-                                ControllaDati = False
-                                Exit Function
-                            Else
-                                DatoAnomaloDettagli = True
-                            End If
-
-                        End If
-                    End If
                 End If
 
 
+            End If
+            If Trim(txtDB601004.Text) <> "" Then
+                If Not (chkDB601001.Checked) Then
+                    If MsgBox("In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
+                        tabCertificazione.TabPages.Item("tabG").Selected = True
+                        UiTabPageG.TabPages("UiTabPageG9").Selected = True
+                        chkDB601001.Focus()
+                        ControllaDati = False
+                        Exit Function
+                    Else
+                        DatoAnomaloDettagli = True
+                    End If
+
+                End If
             End If
             '(602, 603, 604, 605, 606, 607, 608 e 609) 004, 001 e A07
             t = txtDB602004
@@ -1911,7 +1910,7 @@ Partial Public Class frmCU
                         If MsgBox("Campo 6 obbligatorio nel quadro lavoratore autonomo. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                             tabCertificazione.TabPages.Item("tabH").Selected = True
                             UiTabPageH.TabPages("UiTabPageH1").Selected = True
-                            txtAU001004.Focus()
+                            cmbAU001006.Focus()
                             ControllaDati = False
                             Exit Function
                         Else
@@ -2003,41 +2002,41 @@ Partial Public Class frmCU
                             DatoAnomaloDettagli = True
                         End If
                     End If
-                End If
 
-                If txtAU001013.Value <> 0 Then
-                    If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 13 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
-                        tabCertificazione.TabPages.Item("tabH").Selected = True
-                        UiTabPageH.TabPages("UiTabPageH1").Selected = True
-                        txtAU001013.Focus()
-                        ControllaDati = False
-                        Exit Function
-                    Else
-                        DatoAnomaloDettagli = True
+                    If txtAU001013.Value <> 0 Then
+                        If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 13 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
+                            tabCertificazione.TabPages.Item("tabH").Selected = True
+                            UiTabPageH.TabPages("UiTabPageH1").Selected = True
+                            txtAU001013.Focus()
+                            ControllaDati = False
+                            Exit Function
+                        Else
+                            DatoAnomaloDettagli = True
+                        End If
                     End If
-                End If
 
-                If txtAU001015.Value <> 0 Then
-                    If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 15 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
-                        tabCertificazione.TabPages.Item("tabH").Selected = True
-                        UiTabPageH.TabPages("UiTabPageH1").Selected = True
-                        txtAU001015.Focus()
-                        ControllaDati = False
-                        Exit Function
-                    Else
-                        DatoAnomaloDettagli = True
+                    If txtAU001015.Value <> 0 Then
+                        If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 15 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
+                            tabCertificazione.TabPages.Item("tabH").Selected = True
+                            UiTabPageH.TabPages("UiTabPageH1").Selected = True
+                            txtAU001015.Focus()
+                            ControllaDati = False
+                            Exit Function
+                        Else
+                            DatoAnomaloDettagli = True
+                        End If
                     End If
-                End If
 
-                If txtAU001016.Value <> 0 Then
-                    If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 16 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
-                        tabCertificazione.TabPages.Item("tabH").Selected = True
-                        UiTabPageH.TabPages("UiTabPageH1").Selected = True
-                        txtAU001016.Focus()
-                        ControllaDati = False
-                        Exit Function
-                    Else
-                        DatoAnomaloDettagli = True
+                    If txtAU001016.Value <> 0 Then
+                        If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 16 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
+                            tabCertificazione.TabPages.Item("tabH").Selected = True
+                            UiTabPageH.TabPages("UiTabPageH1").Selected = True
+                            txtAU001016.Focus()
+                            ControllaDati = False
+                            Exit Function
+                        Else
+                            DatoAnomaloDettagli = True
+                        End If
                     End If
                 End If
 
@@ -2062,7 +2061,7 @@ Partial Public Class frmCU
                     If MsgBox("Il campo 17 non può essere superiore alla somma del campo 15 più il campo 16 del quadro lavoratore autonomo. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                         tabCertificazione.TabPages.Item("tabH").Selected = True
                         UiTabPageH.TabPages("UiTabPageH1").Selected = True
-                        txtAU001014.Focus()
+                        txtAU001017.Focus()
                         ControllaDati = False
                         Exit Function
                     Else
@@ -2077,7 +2076,7 @@ Partial Public Class frmCU
                     If MsgBox("Campo 19 non può essere superiore al campo 18 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                         tabCertificazione.TabPages.Item("tabH").Selected = True
                         UiTabPageH.TabPages("UiTabPageH1").Selected = True
-                        txtAU001008.Focus()
+                        txtAU001019.Focus()
                         ControllaDati = False
                         Exit Function
                     Else
