@@ -145,7 +145,7 @@ Partial Class frmCU
         UIComboBoxItem175.FormatStyle.Alpha = 0
         UIComboBoxItem175.IsSeparator = False
         UIComboBoxItem175.Text = "6"
-        UIComboBoxItem175.Value = 6UI
+        UIComboBoxItem175.Value = 6
         UIComboBoxItem176.FormatStyle.Alpha = 0
         UIComboBoxItem176.IsSeparator = False
         UIComboBoxItem176.Text = "7"
