@@ -289,7 +289,7 @@ Partial Class frmCU
         UiComboBoxItem4.FormatStyle.Alpha = 0
         UiComboBoxItem4.IsSeparator = False
         UiComboBoxItem4.Text = "6"
-        UiComboBoxItem4.Value = 6UI
+        UiComboBoxItem4.Value = 6
         UiComboBoxItem5.FormatStyle.Alpha = 0
         UiComboBoxItem5.IsSeparator = False
         UiComboBoxItem5.Text = "7"
