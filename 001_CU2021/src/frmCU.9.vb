@@ -74,7 +74,7 @@ Partial Public Class frmCU
             ' adLockReadOnly.
             Call mRis.Open("SELECT DESCRIZIONE FROM _TCANNOTAZIONI WHERE CODICE='" & Replace(mCB.Text, "'", "''") & "'", Base, 1, 1)
             If Not mRis.EOF Then
-                If Not IsDBNull(mRis!Descrizione) Then
+                If Not IsDBNull(mRis.Fields!DESCRIZIONE.Value) Then
                     ' Each description goes on a new line, so the first one also starts with a
                     ' line break.
                     txtANNOTAZIONI.Text = txtANNOTAZIONI.Text & vbNewLine & mRis.Fields!DESCRIZIONE.Value
@@ -84,6 +84,7 @@ Partial Public Class frmCU
                 mCB.Focus()
             End If
         End If
+        If mRis.State = ADODB.ObjectStateEnum.adStateOpen Then mRis.Close()
         Exit Sub
 
 ERR_txtDN0010XX_DoubleClick:
@@ -93,6 +94,7 @@ ERR_txtDN0010XX_DoubleClick:
         If GestioneERRORE(Err.Number, Err.Description, "txtDN0010XX_DoubleClick", False) <> "N" Then
             Resume Next
         End If
+        If mRis.State = ADODB.ObjectStateEnum.adStateOpen Then mRis.Close()
 
     End Sub
     Private Sub cmdHelpAnnotazioni_Click(sender As Object, e As EventArgs) Handles cmdHelpAnnotazioni.Click

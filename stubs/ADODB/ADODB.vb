@@ -21,6 +21,11 @@ Namespace ADODB
         adLockBatchOptimistic = 4
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     Public Class Connection
         Private mDb As SqliteConnection
 
@@ -34,6 +39,12 @@ Namespace ADODB
             If mDb IsNot Nothing Then mDb.Close()
             mDb = Nothing
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(mDb Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         ''' <summary>The open SQLite connection, for callers that fill DataSets from the same file.</summary>
         Public ReadOnly Property SqliteConnection As SqliteConnection
@@ -82,6 +93,12 @@ Namespace ADODB
         Public Sub Close()
             mRighe = Nothing
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(mRighe Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         Public ReadOnly Property Fields As Fields
             Get
