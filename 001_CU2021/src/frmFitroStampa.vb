@@ -41,7 +41,7 @@ Public Class frmFitroStampa
             Call Mris.Open("SELECT ORDINEINTERNO FROM D WHERE ID=" & CLng(Val(frmModello.lblID.Text)) & " GROUP BY ORDINEINTERNO ORDER BY ORDINEINTERNO", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
             Do While Not Mris.EOF
-                If Not IsDBNull(Mris!ORDINEINTERNO) Then
+                If Not IsDBNull(Mris.Fields!ORDINEINTERNO.Value) Then
                     ' Null and blank groups are skipped, so they can only be printed through
                     ' "Tutti".
                     If Trim(Mris.Fields!ORDINEINTERNO.Value) <> "" Then
