@@ -55,6 +55,9 @@ Partial Public Class clsStampaModelloOrdinario
 		
 		' Zeros in these fields are blanked so they print as empty boxes. This has to run before
 		' the drawing below.
+		If Dato(5) = "0" Then Dato(5) = ""
+		If Dato(14) = "0" Then Dato(14) = ""
+		If Dato(15) = "0" Then Dato(15) = ""
 		If Dato(101) = "0" Then Dato(101) = ""
 		If Dato(105) = "0" Then Dato(105) = ""
 		
@@ -177,7 +180,7 @@ Partial Public Class clsStampaModelloOrdinario
 		
 		If Len(Dato(402)) = 0 Then Dato(402) = "0"
 		Pdf.ShowTextAt(190, 586, DaBooleanAX(Dato(402)))
-		If Dato(403) = "0" Then Dato(403) = ""
+		If Len(Dato(403)) = 0 Then Dato(403) = "0"
 		Pdf.ShowTextAt(247, 586, DaBooleanAX(Dato(403)))
 		
 		Pdf.ShowTextAt(305, 586, Dato(404))
@@ -192,7 +195,7 @@ Partial Public Class clsStampaModelloOrdinario
 		Pdf.ShowTextAt(543, 647, Dato(413))
 		Pdf.ShowTextAt(118, 670, FormattaADestra(Dato(414), 11, 2))
 		Pdf.ShowTextAt(213, 670, FormattaADestra(Dato(415), 11, 2))
-		If Dato(416) = "0" Then Dato(416) = ""
+		If Len(Dato(416)) = 0 Then Dato(416) = "0"
 		Pdf.ShowTextAt(332, 670, DaBooleanAX(Dato(416)))
 		
 		' Every field is already written at this point, so nothing added after this call reaches
