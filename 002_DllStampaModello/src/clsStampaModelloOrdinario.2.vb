@@ -84,8 +84,8 @@ Partial Public Class clsStampaModelloOrdinario
         Next iInd1
 
 CercaDati:
-        ' Zero selects all payees. The filter is only assigned here and never cleared.
-        If Progressivo <> 0 Then FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " "
+        ' Zero selects all payees and clears the filter.
+        If Progressivo <> 0 Then FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " " Else FiltroSingoloprogessivo = ""
 
         '*******************************
         '*******************************
@@ -149,7 +149,7 @@ CercaDati:
                 CreaFoglio10(TestoCampiG8, "1", "1", "XXX")
                 SvuotaCampiTest(TestoCampiG9, 0, TestoCampiG9.Length)
                 CreaFoglio11(TestoCampiG9, "1", "1", "XXX")
-                SvuotaCampiTest(TestoCampiDN, 1, TestoCampi.Length)
+                SvuotaCampiTest(TestoCampiDN, 1, TestoCampiDN.Length)
                 CreaFoglio12(TestoCampiDN, "1", "1", "XXX")
                 SvuotaCampiTest(TestoCampiH, 1, TestoCampiH.Length)
                 CreaFoglio13(TestoCampiH, "1", "1", "XXX")
@@ -157,6 +157,9 @@ CercaDati:
                 CreaFoglio14(TestoCampiL, "1", "1", "XXX")
                 ' Test mode prints all 14 sheets with dummy values and returns without reading any
                 ' company data.
+                Base.Close()
+                Base = Nothing
+                Cursor.Current = Cursors.Default
                 Exit Function
             End If
         End If
@@ -367,8 +370,8 @@ LeggiFoglio3:
         '*******************************
         '*******************************
         Dim iInd4 As Integer
-        ' The 16 payee CF boxes are cleared once, before the payee loop. For each payee, only the
-        ' first Len(CF) positions are overwritten.
+        ' The 16 payee CF boxes are cleared before the payee loop and again for each payee,
+        ' before the first Len(CF) positions are overwritten.
         For iInd4 = 1 To 16
             CFSPEZZATO(iInd4) = ""
         Next iInd4
@@ -411,6 +414,9 @@ LeggiFoglio3:
             TestoCampiD(10) = TestoCODICEATTAZ
             TestoCampiD(11) = TestoCODICESEDEAZ
             TestoCampiD(12) = RsD.Fields("CF").Value
+            For iInd4 = 1 To 16
+                CFSPEZZATO(iInd4) = ""
+            Next iInd4
             If Len(RsD.Fields("CF").Value) > 0 Then
                 Dim NChDaStampare As Integer = Len(RsD.Fields("CF").Value)
                 Dim GeneraChars As Integer
@@ -681,6 +687,7 @@ LeggiFogli7:
                 '*******************************
                 SvuotaCampi(TestoCampiG5, 0, TestoCampiG5.Length)
                 SvuotaCampi(TestoCampiG4, 0, TestoCampiG4.Length)
+                SvuotaCampi(TestoCampiG7, 0, TestoCampiG7.Length)
                 RsG1 = New ADODB.RecordsetClass
                 ' G2 is opened again for the same payee and module. It feeds sheets 7 and 8 and
                 ' the first half of sheet 9.
@@ -909,7 +916,8 @@ LeggiFogli7:
                     Next
                     CreaFoglio8(TestoCampiG6, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value)
 
-                    ' These arrays are cleared only when a G2 row exists for this module.
+                    ' These arrays are cleared here when a G2 row exists for this module.
+                    ' TestoCampiG7 is also cleared before G2 is read.
                     SvuotaCampi(TestoCampiG7, 0, TestoCampiG7.Length)
                     SvuotaCampi(TestoCampiNumeri, 0, TestoCampiNumeri.Length)
                     SvuotaCampi(TestoTickDC13B, 0, TestoTickDC13B.Length)
@@ -1090,7 +1098,7 @@ LeggiFogli7:
                     '*************
                     CreaFoglio11(TestoCampiG9, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value)
 
-                    SvuotaCampi(TestoCampiDN, 1, TestoCampi.Length)
+                    SvuotaCampi(TestoCampiDN, 1, TestoCampiDN.Length)
                     '*************
                     '*************
                     TestoCampiDN(1) = RsG1.Fields("DN001001").Value
@@ -1407,9 +1415,15 @@ drORR:
         ' When GestioneERRORE returns anything other than "N", Resume Next continues at the
         ' statement after the one that failed. Only that one assignment is skipped, so its cell
         ' keeps the value the clearing step gave it, and the printing goes on. When it returns
-        ' "N", the cursor is reset and the function returns whatever IniziaStampa held at that
-        ' moment.
+        ' "N", the open recordsets and the database are closed, the cursor is reset and the
+        ' function returns whatever IniziaStampa held at that moment.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - Compare", False) <> "N" Then Resume Next
+
+        If Not RsG1 Is Nothing AndAlso RsG1.State = ADODB.ObjectStateEnum.adStateOpen Then RsG1.Close()
+        If Not RsG Is Nothing AndAlso RsG.State = ADODB.ObjectStateEnum.adStateOpen Then RsG.Close()
+        If Not RsD Is Nothing AndAlso RsD.State = ADODB.ObjectStateEnum.adStateOpen Then RsD.Close()
+        If Not Base Is Nothing AndAlso Base.State = ADODB.ObjectStateEnum.adStateOpen Then Base.Close()
+        Base = Nothing
 
         Cursor.Current = Cursors.Default
 
