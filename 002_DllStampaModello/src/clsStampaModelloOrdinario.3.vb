@@ -123,6 +123,7 @@ L0:
         End If
 
         FileP.SaveToFile(NomeFile, False)
+        If System.IO.File.Exists(NomeFile) = False Then Exit Sub
 
         LsvItem.Text = NomeFile
         ' The subitem holds the page's zero-based position as three digits, taken before the add;
@@ -340,8 +341,8 @@ L0:
         pdfFoglio.ShowTextAt(236, 255, Dato(19))
         pdfFoglio.ShowTextAt(368, 255, Dato(20))
         pdfFoglio.ShowTextAt(410, 255, Dato(21))
-        pdfFoglio.ShowTextAt(445, 255, Dato(22))
         If Dato(22) = "0" Then Dato(22) = ""
+        pdfFoglio.ShowTextAt(445, 255, Dato(22))
         pdfFoglio.ShowTextAt(485, 255, Dato(23))
         pdfFoglio.ShowTextAt(530, 255, Dato(24))
 
