@@ -201,7 +201,7 @@ Partial Public Class clsStampaModelloOrdinario
 
         Y = 662 'prima era a 652 portato a 662 + 10 per inserimento tfr 2024
         MyPDF.ShowTextAt(126, Y, Dato(71)) 'Voce di costo 1
-        If Dato(72) = "0" Then Dato(72) = "0"  '72.Codice oraio 1 da 1 a 11
+        If Dato(72) = "0" Then Dato(72) = ""  '72.Codice oraio 1 da 1 a 11
         ' "1" crosses all eleven hour-code boxes.
         If Dato(72) = "1" Then Dato(72) = "XXXXXXXXXXX"
         ' Each character goes to its own box. A value shorter than 11 characters leaves the
