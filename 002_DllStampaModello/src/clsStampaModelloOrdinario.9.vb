@@ -57,7 +57,7 @@ Partial Public Class clsStampaModelloOrdinario
         RigaY = 112
         objPDF.ShowTextAt(137, RigaY, FormattaADestra(Dato(806), 11, 2))
         objPDF.ShowTextAt(223, RigaY, FormattaADestra(Dato(807), 11, 2))
-        objPDF.ShowTextAt(301, RigaY, FormattaADestra(Dato(808), 11, 2))
+        objPDF.ShowTextAt(309, RigaY, FormattaADestra(Dato(808), 11, 2))
         objPDF.ShowTextAt(396, RigaY, FormattaADestra(Dato(809), 11, 2))
         objPDF.ShowTextAt(482, RigaY, FormattaADestra(Dato(810), 11, 2))
 
