@@ -61,8 +61,8 @@ Partial Public Class clsStampaModelloSintetico
         For i = 0 To 16
             CFI(i) = ""
         Next
-        ' A nonzero Progressivo limits the per-person query to that one person.
-        If Progressivo <> 0 Then FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " "
+        ' A nonzero Progressivo limits the per-person query to that one person; zero clears the filter.
+        If Progressivo <> 0 Then FiltroSingoloprogessivo = " AND PROGRESSIVO=" & Progressivo & " " Else FiltroSingoloprogessivo = ""
         Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         frmProg = New frmProgresso
         frmProg.Show()
@@ -128,7 +128,7 @@ Partial Public Class clsStampaModelloSintetico
 
                 CreaFoglio8(UH, "1", "1", "XXX")
 
-                Return IniziaStampa
+                GoTo EndSub
 
             End If
         End If
@@ -225,6 +225,9 @@ Partial Public Class clsStampaModelloSintetico
             DA(11) = dCodiceSede
 
             DA(12) = dbA.Fields("CF").Value
+            For i = 1 To 16
+                CFSPEZZATO(i) = ""
+            Next
             If Len(dbA.Fields("CF").Value) > 0 Then
                 For i = 1 To Len(dbA.Fields("CF").Value)
                     CFSPEZZATO(i) = Mid(dbA.Fields("CF").Value, i, 1)
@@ -635,6 +638,7 @@ Partial Public Class clsStampaModelloSintetico
                         DD(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
                     Next
                     CreaFoglio4(DD, dbB.Fields("PROGRESSIVO").Value, dbB.Fields("MODULO").Value, dbA.Fields("CF").Value, UC)
+                    SvuotaCampi(DE, 0, 920)
                     For i = 1 To 39
                         If i = 13 Then
 
@@ -968,6 +972,12 @@ errHandler:   'Gestione dell'errore
         End If
 
 EndSub2:
+        If Not dbD Is Nothing AndAlso dbD.State = ADODB.ObjectStateEnum.adStateOpen Then dbD.Close()
+        If Not dbC Is Nothing AndAlso dbC.State = ADODB.ObjectStateEnum.adStateOpen Then dbC.Close()
+        If Not dbB Is Nothing AndAlso dbB.State = ADODB.ObjectStateEnum.adStateOpen Then dbB.Close()
+        If Not dbA Is Nothing AndAlso dbA.State = ADODB.ObjectStateEnum.adStateOpen Then dbA.Close()
+        If Not Base Is Nothing AndAlso Base.State = ADODB.ObjectStateEnum.adStateOpen Then Base.Close()
+        Base = Nothing
         Cursor.Current = System.Windows.Forms.Cursors.Default
         Return IniziaStampa
 
