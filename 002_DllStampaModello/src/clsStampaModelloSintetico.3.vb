@@ -120,8 +120,11 @@ LeggeErrore:
         FrmL.lstvLista.Items.Add(it)
 
 
-        ' Blocks until the saved file is visible on disk.
-        Do While (System.IO.File.Exists(Percorso) = False)
+        ' Waits up to about five seconds for the saved file to be visible on disk.
+        Dim Attese As Integer = 0
+        Do While (System.IO.File.Exists(Percorso) = False) And Attese < 50
+            Threading.Thread.Sleep(100)
+            Attese = Attese + 1
         Loop
         ' The one-second pause keeps the next save's timestamp name distinct from this one.
         Threading.Thread.Sleep(1000)
