@@ -199,7 +199,7 @@ Partial Public Class clsStampaModelloSintetico
         RigoAttuale = 662
 
         pdfdoc.ShowTextAt(126, RigoAttuale, Dato(71))
-        If Dato(72) = "0" Then Dato(72) = "0"
+        If Dato(72) = "0" Then Dato(72) = ""
         ' "1" becomes eleven X characters so each of the eleven boxes gets a mark. Other values
         ' are spread one character per box. Mid returns an empty string past the end, so shorter
         ' values leave the remaining boxes empty.
