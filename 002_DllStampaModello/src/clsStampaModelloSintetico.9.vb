@@ -47,6 +47,9 @@ Partial Public Class clsStampaModelloSintetico
 
         ' Zero amounts are cleared before anything is drawn, so an empty value shows as a blank
         ' box instead of 0.
+        If Dato(5) = "0" Then Dato(5) = ""
+        If Dato(14) = "0" Then Dato(14) = ""
+        If Dato(15) = "0" Then Dato(15) = ""
         If Dato(101) = "0" Then Dato(101) = ""
         If Dato(105) = "0" Then Dato(105) = ""
         If Dato(114) = "0" Then Dato(114) = ""
