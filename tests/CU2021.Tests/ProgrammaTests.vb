@@ -97,6 +97,33 @@ Public Class ProgrammaTests
     End Sub
 
     <Test>
+    Public Sub J4_IControlliSeguonoCategoriaConiugeECodiceDelQuadroH()
+        Scheda(Sub(f)
+                   Anagrafica(f)
+                   f.txtDB001021.Value = 100D
+                   f.chkQuadroG.Checked = True
+                   f.txtDB601004.Text = "VRDGPP80A01F205Q"
+                   f.cmdOK.PerformClick()
+               End Sub)
+        CollectionAssert.Contains(Utente.Messaggi, "Campo 20 - Comune obbligatorio. Continuare?")
+        CollectionAssert.Contains(Utente.Messaggi, "In presenza del Codice fiscale del coniuge è obbligatorio spuntare il campo coniuge. Continuare?")
+
+        Utente.Messaggi.Clear()
+        Scheda(Sub(f)
+                   f.txtCF.Text = "VRDGPP80A01F205Q"
+                   Pilota.Solleva(f.txtCF, "LostFocus")
+                   f.txtCOGNOME.Text = "VERDI"
+                   f.txtNOME.Text = "GIUSEPPE"
+                   f.chkQuadroH.Checked = True
+                   f.cmbAU001001.SelectedValue = "N"
+                   f.txtAU001013.Value = 50D
+                   f.cmdOK.PerformClick()
+               End Sub)
+        Assert.IsEmpty(Utente.Messaggi.Where(Function(m) m.Contains("diverso da 'N'")))
+        Assert.AreEqual(2, Finestra.lstPercipienti.Items.Count)
+    End Sub
+
+    <Test>
     Public Sub J5_IModuliDelQuadroGSiAggiungonoEliminanoERinumerano()
         Scheda(Sub(f)
                    Anagrafica(f)

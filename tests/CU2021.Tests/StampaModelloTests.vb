@@ -74,6 +74,18 @@ Public Class StampaModelloTests
     End Sub
 
     <Test>
+    Public Sub SinteticoUnCodiceFiscaleCortoNonTieneLeCifreDelPrecedente()
+        Db.Percipiente(3, "00743110157", "ZETA", "SRL")
+        Dim Stampa As New clsStampaModelloSintetico
+        Assert.IsTrue(Stampa.IniziaStampa(Modelli("Sintetico"), "1", Db.StringaConnessione, "1", 0, "COGNOME", ""))
+        Stampa.StampaDefinitivamente("Modello_CU_2021", Uscita, True)
+        Dim Testo As String = Regex.Replace(BancaDati.TestoPdf(Path.Combine(Uscita, "Modello_CU_2021.pdf")), "\s", "")
+        StringAssert.Contains("VRDGPP80A01F205Q", Testo)
+        StringAssert.Contains("00743110157", Testo)
+        StringAssert.DoesNotContain("00743110157F205Q", Testo)
+    End Sub
+
+    <Test>
     Public Sub UnModelloMancanteNonStampaNulla()
         Dim Cartella As String = Path.Combine(Db.Cartella, "Sintetico")
         Directory.CreateDirectory(Cartella)
