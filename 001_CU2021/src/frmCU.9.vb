@@ -70,9 +70,8 @@ Partial Public Class frmCU
         ' Every control in the Handles list must be an EditBox, or this assignment fails.
         mCB = sender
         If Trim(mCB.Text) <> "" Then
-            ' Quotes are doubled so the code stays a single SQL literal. 1, 1 are adOpenKeyset and
-            ' adLockReadOnly.
-            Call mRis.Open("SELECT DESCRIZIONE FROM _TCANNOTAZIONI WHERE CODICE='" & Replace(mCB.Text, "'", "''") & "'", Base, 1, 1)
+            ' Quotes are doubled so the code stays a single SQL literal.
+            Call mRis.Open("SELECT DESCRIZIONE FROM _TCANNOTAZIONI WHERE CODICE='" & Replace(mCB.Text, "'", "''") & "'", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
             If Not mRis.EOF Then
                 If Not IsDBNull(mRis.Fields!DESCRIZIONE.Value) Then
                     ' Each description goes on a new line, so the first one also starts with a
