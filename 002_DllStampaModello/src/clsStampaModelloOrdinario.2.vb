@@ -514,36 +514,36 @@ LeggiFoglio4:
                     ' Each field name is built from its cell index. Format(7, "000") gives
                     ' "DB001007" for cell 7, so the cell index always equals the last three digits
                     ' of the field.
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 21 To 36
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 TestoCampiG1(51) = RsG.Fields("DB001051").Value
                 TestoCampiG1(52) = RsG.Fields("DB001052").Value
                 TestoCampiG1(54) = RsG.Fields("DB001054").Value
                 TestoCampiG1(55) = RsG.Fields("DB001055").Value
                 For ContaMOduli = 61 To 64
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 71 To 75
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 81 To 85
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 91 To 94
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 TestoCampiG1(101) = RsG.Fields("DB001101").Value
                 TestoCampiG1(102) = RsG.Fields("DB001102").Value
                 TestoCampiG1(111) = RsG.Fields("DB001111").Value
                 TestoCampiG1(112) = RsG.Fields("DB001112").Value
                 For ContaMOduli = 121 To 128
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 131 To 133
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 TestoCampiG1(141) = RsG.Fields("DB001141").Value
                 TestoCampiG1(142) = RsG.Fields("DB001142").Value
@@ -552,7 +552,7 @@ LeggiFoglio4:
                 TestoCampiG1(152) = RsG.Fields("DB001152").Value
                 TestoCampiG1(153) = RsG.Fields("DB001153").Value
                 For ContaMOduli = 161 To 166
-                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG1(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 '*******************************
                 '*******************************
@@ -574,36 +574,36 @@ LeggiFoglio5:
                 SvuotaCampi(TestoCampiG2, 0, TestoCampiG2.Length)
                 ' Sheet 5 still reads from the G1 row in RsG. No second query is made here.
                 For ContaMOduli = 261 To 264
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 271 To 275
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 281 To 285
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 291 To 294
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 TestoCampiG2(301) = RsG.Fields("DB001301").Value
                 TestoCampiG2(302) = RsG.Fields("DB001302").Value
                 For ContaMOduli = 311 To 312
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 321 To 328
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 331 To 333
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 341 To 352
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 361 To 385
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 391 To 410
-                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG2(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 '*******************************
                 '*******************************
@@ -625,19 +625,19 @@ LeggiFoglio6:
                 '*******************************
                 SvuotaCampi(TestoCampiG3, 0, TestoCampiG3.Length)
                 For ContaMOduli = 411 To 413
-                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 415 To 427
-                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 431 To 444
-                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 455 To 459
-                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 461 To 469
-                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiG3(ContaMOduli) = RsG.Fields("DB001" & Format(ContaMOduli, "000")).Value
                 Next
                 '*******************************
                 '*******************************
@@ -650,25 +650,25 @@ LeggiFoglio6:
                 RsG1.Open("SELECT * FROM G2 WHERE ID=" & Val(Idc) & " AND CodiceAz='" & Replace(CodiceAzienda, "'", "''") & "' AND PROGRESSIVO=" & RsD.Fields("PROGRESSIVO").Value & " AND MODULO=" & RsG.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                 If RsG1.EOF = False Then
                     For ContaMOduli = 470 To 476
-                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 478 To 488
-                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     ' The two halves of a split field are joined with "-". For example, "12" and
                     ' "3" print as "12-3".
                     TestoCampiG3(489) = RsG1.Fields("DB001A89").Value & "-" & RsG1.Fields("DB001B89").Value
                     For ContaMOduli = 490 To 501
-                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 511 To 516
-                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 519 To 526
-                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 531 To 550
-                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG3(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     CreaFoglio6(TestoCampiG3, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value)
                 End If
@@ -702,25 +702,25 @@ LeggiFogli7:
                     ' Cells 531 to 550 read the same G2 fields that sheet 6 used above, now into
                     ' TestoCampiG5.
                     For ContaMOduli = 531 To 554
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 561 To 566
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 571 To 581
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 591 To 601
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 611 To 620
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 631 To 632
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 641 To 643
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     'VADO A CERCARE I DATI DA PORTARE NEL MODULO 7 H
                     If RsG1.Fields("DB601001").Value = True Then
@@ -896,23 +896,23 @@ LeggiFogli7:
                     TestoCampiG4(67) = RsG1.Fields("DB610001").Value
 
                     For ContaMOduli = 701 To 713
-                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG5(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     CreaFoglio7(TestoCampiG5, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value, TestoCampiG4)
                     SvuotaCampi(TestoCampiG6, 0, TestoCampiG6.Length)
                     ' Sheet 8 reuses DB001701 to DB001712, the same fields sheet 7 took, adding
                     ' 741 to 775.
                     For ContaMOduli = 701 To 712
-                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 741 To 746
-                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 761 To 766
-                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 771 To 775
-                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG6(ContaMOduli) = RsG1.Fields("DB001" & Format(ContaMOduli, "000")).Value
                     Next
                     CreaFoglio8(TestoCampiG6, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value)
 
@@ -930,7 +930,7 @@ LeggiFogli7:
                         If ContaMOduli = 13 Then
                             TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001A13").Value & RsG1.Fields("DC001B13").Value
                         Else
-                            TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001" & Format(ContaMOduli, "000").ToString).Value
+                            TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001" & Format(ContaMOduli, "000")).Value
                         End If
                     Next
                 End If
@@ -950,10 +950,10 @@ LeggiFogli7:
                     ' Sheets 9 to 12 are printed only when a G3 row exists for this payee and
                     ' module.
                     For ContaMOduli = 40 To 65
-                        TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001" & Format(ContaMOduli, "000")).Value
                     Next
                     For ContaMOduli = 71 To 76
-                        TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG7(ContaMOduli) = RsG1.Fields("DC001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     ' Each of the first 12 characters of the trimmed DC001008 value becomes one
@@ -1026,21 +1026,21 @@ LeggiFogli7:
                         ' From 801 on, most DF001 cells are copied directly. Those at 820 to 822,
                         ' 835 to 837, 857 to 859, 875 and 883 are each built from an A/B pair
                         ' joined with "-".
-                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     TestoCampiG8(820) = RsG1.Fields("DF001A20").Value & "-" & RsG1.Fields("DF001B20").Value
                     TestoCampiG8(821) = RsG1.Fields("DF001A21").Value & "-" & RsG1.Fields("DF001B21").Value
                     TestoCampiG8(822) = RsG1.Fields("DF001A22").Value & "-" & RsG1.Fields("DF001B22").Value
                     For ContaMOduli = 823 To 834
-                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     TestoCampiG8(835) = RsG1.Fields("DF001A35").Value & "-" & RsG1.Fields("DF001B35").Value
                     TestoCampiG8(836) = RsG1.Fields("DF001A36").Value & "-" & RsG1.Fields("DF001B36").Value
                     TestoCampiG8(837) = RsG1.Fields("DF001A37").Value & "-" & RsG1.Fields("DF001B37").Value
                     For ContaMOduli = 838 To 853
-                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     TestoCampiG8(854) = RsG1.Fields("DF001854").Value
@@ -1051,17 +1051,17 @@ LeggiFogli7:
                     TestoCampiG8(858) = RsG1.Fields("DF001A58").Value & "-" & RsG1.Fields("DF001B58").Value
                     TestoCampiG8(859) = RsG1.Fields("DF001A59").Value & "-" & RsG1.Fields("DF001B59").Value
                     For ContaMOduli = 860 To 874
-                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     TestoCampiG8(875) = RsG1.Fields("DF001A75").Value & "-" & RsG1.Fields("DF001B75").Value
                     For ContaMOduli = 876 To 882
-                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     TestoCampiG8(883) = RsG1.Fields("DF001A83").Value & "-" & RsG1.Fields("DF001B83").Value
                     For ContaMOduli = 884 To 893
-                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000").ToString).Value
+                        TestoCampiG8(ContaMOduli) = RsG1.Fields("DF001" & Format(ContaMOduli, "000")).Value
                     Next
 
                     CreaFoglio10(TestoCampiG8, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value)
@@ -1357,22 +1357,22 @@ LeggiFoglio14:
                 ' Each cell index equals its field number, and 416 is the last cell of
                 ' TestoCampiL.
                 For ContaMOduli = 1 To 16
-                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 101 To 116
-                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 201 To 216
-                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 301 To 316
-                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 301 To 316
-                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000")).Value
                 Next
                 For ContaMOduli = 401 To 416
-                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000").ToString).Value
+                    TestoCampiL(ContaMOduli) = RsG.Fields("LB001" & Format(ContaMOduli, "000")).Value
                 Next
                 '*******************************
                 '*******************************

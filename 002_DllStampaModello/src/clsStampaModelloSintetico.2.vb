@@ -303,10 +303,10 @@ Partial Public Class clsStampaModelloSintetico
                 ' Field names are "DB001" plus the index padded to three digits. Example: i = 5
                 ' reads DB001005.
                 For i = 1 To 14
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 21 To 36
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
 
                 DB(51) = dbB.Fields("DB001051").Value
@@ -327,10 +327,10 @@ Partial Public Class clsStampaModelloSintetico
                 DB(94) = dbB.Fields("DB001094").Value
 
                 For i = 121 To 127
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 131 To 133
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
 
                 DB(263) = dbB.Fields("DB001263").Value
@@ -357,18 +357,18 @@ Partial Public Class clsStampaModelloSintetico
                 DB(333) = dbB.Fields("DB001333").Value
 
                 For i = 341 To 352
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 361 To 385
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
 
 
                 For i = 391 To 393
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 400 To 402
-                    DB(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DB(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 CreaFoglio2(DB, dbB.Fields("PROGRESSIVO").Value, dbB.Fields("MODULO").Value, dbA.Fields("CF").Value)
 
@@ -377,13 +377,13 @@ Partial Public Class clsStampaModelloSintetico
                 For i = 411 To 413
                     ' DC cells 411 to 469 come from the G1 row, and cells from 470 on come from
                     ' the matching G2 row.
-                    DC(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DC(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 415 To 423
-                    DC(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DC(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 431 To 437
-                    DC(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DC(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
 
                 DC(440) = dbB.Fields("DB001440").Value
@@ -392,10 +392,10 @@ Partial Public Class clsStampaModelloSintetico
                 DC(444) = dbB.Fields("DB001444").Value
 
                 For i = 455 To 457
-                    DC(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DC(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 For i = 462 To 465
-                    DC(i) = dbB.Fields("DB001" & Format(i, "000").ToString).Value
+                    DC(i) = dbB.Fields("DB001" & Format(i, "000")).Value
                 Next
                 DC(469) = dbB.Fields("DB001469").Value
 
@@ -405,7 +405,7 @@ Partial Public Class clsStampaModelloSintetico
                 ' 6 is still produced below.
                 If dbC.EOF = False Then
                     For i = 470 To 474
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
 
                     DC(478) = dbC.Fields("DB001478").Value
@@ -416,25 +416,25 @@ Partial Public Class clsStampaModelloSintetico
                     DC(483) = dbC.Fields("DB001483").Value
 
                     For i = 496 To 501
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 511 To 516
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 531 To 536
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 538 To 546
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 561 To 564
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 571 To 581
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 591 To 601
-                        DC(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DC(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     DC(611) = dbC.Fields("DB001611").Value
                     DC(612) = dbC.Fields("DB001612").Value
@@ -628,14 +628,14 @@ Partial Public Class clsStampaModelloSintetico
                     UC(67) = dbC.Fields("DB610001").Value
 
                     For i = 701 To 706
-                        DD(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DD(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
 
                     For i = 761 To 766
-                        DD(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DD(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     For i = 771 To 775
-                        DD(i) = dbC.Fields("DB001" & Format(i, "000").ToString).Value
+                        DD(i) = dbC.Fields("DB001" & Format(i, "000")).Value
                     Next
                     CreaFoglio4(DD, dbB.Fields("PROGRESSIVO").Value, dbB.Fields("MODULO").Value, dbA.Fields("CF").Value, UC)
                     SvuotaCampi(DE, 0, 920)
@@ -648,7 +648,7 @@ Partial Public Class clsStampaModelloSintetico
 
 
                         Else
-                            DE(i) = dbC.Fields("DC001" & Format(i, "000").ToString).Value
+                            DE(i) = dbC.Fields("DC001" & Format(i, "000")).Value
                         End If
                     Next
 
@@ -658,13 +658,13 @@ Partial Public Class clsStampaModelloSintetico
                     dbD.Open("SELECT * FROM G3 WHERE ID=" & Idc & " And CodiceAz='" & CodiceAzienda & "' AND PROGRESSIVO=" & dbA.Fields("PROGRESSIVO").Value & " AND MODULO=" & dbB.Fields("MODULO").Value & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
                     If dbD.EOF = False Then
                         For i = 40 To 65
-                            DE(i) = dbD.Fields("DC001" & Format(i, "000").ToString).Value
+                            DE(i) = dbD.Fields("DC001" & Format(i, "000")).Value
                         Next
                         For i = 71 To 76
-                            DE(i) = dbD.Fields("DC001" & Format(i, "000").ToString).Value
+                            DE(i) = dbD.Fields("DC001" & Format(i, "000")).Value
                         Next
                         For i = 801 To 813
-                            DE(i) = dbD.Fields("DF001" & Format(i, "000").ToString).Value
+                            DE(i) = dbD.Fields("DF001" & Format(i, "000")).Value
                         Next
 
 
@@ -915,28 +915,28 @@ Partial Public Class clsStampaModelloSintetico
                 ' UH is filled in blocks of 16 starting at 1, 101, 201, 301 and 401, each read
                 ' from LB001 with the same number.
                 For i = 1 To 16
-                    UH(i) = dbB.Fields("LB001" & Format(i, "000").ToString).Value
+                    UH(i) = dbB.Fields("LB001" & Format(i, "000")).Value
                 Next
 
                 For i = 101 To 116
-                    UH(i) = dbB.Fields("LB001" & Format(i, "000").ToString).Value
+                    UH(i) = dbB.Fields("LB001" & Format(i, "000")).Value
                 Next
 
                 For i = 201 To 216
-                    UH(i) = dbB.Fields("LB001" & Format(i, "000").ToString).Value
+                    UH(i) = dbB.Fields("LB001" & Format(i, "000")).Value
                 Next
 
                 For i = 301 To 316
-                    UH(i) = dbB.Fields("LB001" & Format(i, "000").ToString).Value
+                    UH(i) = dbB.Fields("LB001" & Format(i, "000")).Value
                 Next
 
 
                 For i = 301 To 316
-                    UH(i) = dbB.Fields("LB001" & Format(i, "000").ToString).Value
+                    UH(i) = dbB.Fields("LB001" & Format(i, "000")).Value
                 Next
 
                 For i = 401 To 416
-                    UH(i) = dbB.Fields("LB001" & Format(i, "000").ToString).Value
+                    UH(i) = dbB.Fields("LB001" & Format(i, "000")).Value
                 Next
 
 
