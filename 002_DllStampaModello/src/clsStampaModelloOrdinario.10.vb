@@ -40,8 +40,8 @@ Partial Public Class clsStampaModelloOrdinario
         '916-Causale del vincolato cancellato in corso d'anno
         '917-Somme cancellate in corso d'anno
         Dim PosAppoggio As Short = 0
-        Dim Mod1 As String = ""
-        Dim Mod2 As String = ""
+        Dim Modulo1 As String = ""
+        Dim Modulo2 As String = ""
         Dim RigaNum As Integer = 0
 
 
@@ -56,13 +56,13 @@ Partial Public Class clsStampaModelloOrdinario
         ' The module number has two boxes. "12" puts 1 at 544 and 2 at 560, a single digit such as
         ' "7" goes in the right box, and an empty or longer value prints nothing.
         If Len(MODULO) = 2 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            Mod2 = Mid(MODULO, 2, 1)
-            docPDF.ShowTextAt(544, 27, Mod1)
-            docPDF.ShowTextAt(560, 27, Mod2)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            docPDF.ShowTextAt(544, 27, Modulo1)
+            docPDF.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            docPDF.ShowTextAt(560, 27, Mod1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            docPDF.ShowTextAt(560, 27, Modulo1)
         End If
 
         'Total Riepilogo
@@ -154,8 +154,8 @@ Partial Public Class clsStampaModelloOrdinario
         Dim docPDF As PDFCreatorPilotLib.PDFDocument4 = New PDFCreatorPilotLib.PDFDocument4Class
         Dim fontIndex As Integer
         Dim PosAppoggio As Short = 0
-        Dim Mod1 As String = ""
-        Dim Mod2 As String = ""
+        Dim Modulo1 As String = ""
+        Dim Modulo2 As String = ""
         Dim RigaNum As Integer = 0
 
         docPDF.SetLicenseData("Licensee Name", "LICENSE-KEY-PLACEHOLDER")
@@ -167,13 +167,13 @@ Partial Public Class clsStampaModelloOrdinario
         ' pages stay aligned.
         docPDF.ShowTextAt(128, 27, CF)
         If Len(MODULO) = 2 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            Mod2 = Mid(MODULO, 2, 1)
-            docPDF.ShowTextAt(544, 27, Mod1)
-            docPDF.ShowTextAt(560, 27, Mod2)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            docPDF.ShowTextAt(544, 27, Modulo1)
+            docPDF.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            docPDF.ShowTextAt(560, 27, Mod1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            docPDF.ShowTextAt(560, 27, Modulo1)
         End If
 
         'dichiarazione
@@ -255,8 +255,8 @@ Partial Public Class clsStampaModelloOrdinario
         Dim docPDF As PDFCreatorPilotLib.PDFDocument4 = New PDFCreatorPilotLib.PDFDocument4Class
         Dim fontIndex As Integer
         Dim PosAppoggio As Short = 0
-        Dim Mod1 As String = ""
-        Dim Mod2 As String = ""
+        Dim Modulo1 As String = ""
+        Dim Modulo2 As String = ""
         Dim RigaNum As Integer = 0
         docPDF.SetLicenseData("Licensee Name", "LICENSE-KEY-PLACEHOLDER")
         docPDF.Open(PathModelli & "\13.pdf", "")
@@ -266,13 +266,13 @@ Partial Public Class clsStampaModelloOrdinario
         docPDF.ShowTextAt(128, 27, CF)
 
         If Len(MODULO) = 2 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            Mod2 = Mid(MODULO, 2, 1)
-            docPDF.ShowTextAt(544, 27, Mod1)
-            docPDF.ShowTextAt(560, 27, Mod2)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            docPDF.ShowTextAt(544, 27, Modulo1)
+            docPDF.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            docPDF.ShowTextAt(560, 27, Mod1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            docPDF.ShowTextAt(560, 27, Modulo1)
         End If
 
         'PARTE 1 ------  

@@ -18,13 +18,11 @@ Partial Public Class clsStampaModelloOrdinario
 		Dim Pdf As New PDFCreatorPilotLib.PDFDocument4Class
 		Dim fontNumberTitoloRosso As Integer
 		
-		Dim Modulo1 As Short
+		Dim Modulo1 As String
 		Dim Modulo2 As String
-		Dim Modulo3 As String
 		
-		Modulo1 = 0
+		Modulo1 = ""
 		Modulo2 = ""
-		Modulo3 = ""
 		
 		Pdf.SetLicenseData("Example Licensee", "LICENSE-KEY-PLACEHOLDER")
 		
@@ -43,13 +41,13 @@ Partial Public Class clsStampaModelloOrdinario
 		' A one-digit module goes in the right-hand box (x 560), so "7" and "07" put the 7 in the
 		' same place. Empty or longer values draw nothing.
 		If Len(MODULO) = 2 Then
-			Modulo2 = Mid(MODULO, 1, 1)
-			Modulo3 = Mid(MODULO, 2, 1)
-			Pdf.ShowTextAt(544, 27, Modulo2)
-			Pdf.ShowTextAt(560, 27, Modulo3)
-		ElseIf Len(MODULO) = 1 Then 
-			Modulo2 = Mid(MODULO, 1, 1)
+			Modulo1 = Mid(MODULO, 1, 1)
+			Modulo2 = Mid(MODULO, 2, 1)
+			Pdf.ShowTextAt(544, 27, Modulo1)
 			Pdf.ShowTextAt(560, 27, Modulo2)
+		ElseIf Len(MODULO) = 1 Then 
+			Modulo1 = Mid(MODULO, 1, 1)
+			Pdf.ShowTextAt(560, 27, Modulo1)
 		End If
 		
 		

@@ -13,7 +13,7 @@ Partial Public Class clsStampaModelloOrdinario
     Public Sub CreaFoglio5(Dato() As String, PROGRESSIVO As String, MODULO As String, CF As String)
         Dim NuovoDocumento As New PDFCreatorPilotLib.PDFDocument4Class
         Dim font_f3 As Integer
-        Dim ModA, ModB As String
+        Dim Modulo1, Modulo2 As String
         'apro il modello
         NuovoDocumento.SetLicenseData("Licensee Example", "YOUR-LICENSE-KEY")
         ' PathModelli must be the folder path without a trailing backslash, because "\5.pdf" is
@@ -22,8 +22,8 @@ Partial Public Class clsStampaModelloOrdinario
         ' Lucida Console is monospaced, so strings padded by FormattaADestra line up on their
         ' right edge inside each box. A proportional font would break that alignment.
         font_f3 = NuovoDocumento.AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.fcDefault)
-        ModA = ""
-        ModB = ""
+        Modulo1 = ""
+        Modulo2 = ""
         ' Size 8 stays in effect for every ShowTextAt below. Changing it changes how many padded
         ' characters fit in each box.
         NuovoDocumento.UseFont(font_f3, 8)
@@ -31,13 +31,13 @@ Partial Public Class clsStampaModelloOrdinario
         ' A two-character module goes one character per box. A single character goes right-aligned
         ' into the second box. Any other length leaves both boxes empty.
         If Len(MODULO) = 2 Then
-            ModA = Mid(MODULO, 1, 1)
-            ModB = Mid(MODULO, 2, 1)
-            NuovoDocumento.ShowTextAt(544, 27, ModA)
-            NuovoDocumento.ShowTextAt(560, 27, ModB)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            NuovoDocumento.ShowTextAt(544, 27, Modulo1)
+            NuovoDocumento.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            ModA = Mid(MODULO, 1, 1)
-            NuovoDocumento.ShowTextAt(560, 27, ModA)
+            Modulo1 = Mid(MODULO, 1, 1)
+            NuovoDocumento.ShowTextAt(560, 27, Modulo1)
         End If
         ' y and the x values are fixed positions on the 5.pdf template. Moving a field means
         ' changing these numbers to match the template.

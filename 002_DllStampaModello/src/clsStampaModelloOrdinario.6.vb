@@ -11,15 +11,15 @@ Partial Public Class clsStampaModelloOrdinario
 	Public Sub CreaFoglio6(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
 		Dim THIS_PDF As PDFCreatorPilotLib.PDFDocument4 = New PDFCreatorPilotLib.PDFDocument4Class
 		Dim NP, i As Integer
-		Dim AX1, AX2 As String
+		Dim Modulo1, Modulo2 As String
 		Dim App As String
 		Dim P, Y As Short
 		Dim ddd As String
 		Dim CoordY As Integer
 		Dim C As Char
 		Dim Pag As String
-		AX1 = ""
-		AX2 = ""
+		Modulo1 = ""
+		Modulo2 = ""
 
 		With THIS_PDF
 			.SetLicenseData("LICENSE_NAME", "LICENSE_KEY")
@@ -32,13 +32,13 @@ Partial Public Class clsStampaModelloOrdinario
 			' Two characters fill the two boxes separately, and a single character goes in the
 			' right-hand box. An empty or longer MODULO leaves both boxes blank.
 			If Len(MODULO) = 2 Then
-				AX1 = Mid(MODULO, 1, 1)
-				AX2 = Mid(MODULO, 2, 1)
-				.ShowTextAt(544, 27, AX1)
-				.ShowTextAt(560, 27, AX2)
+				Modulo1 = Mid(MODULO, 1, 1)
+				Modulo2 = Mid(MODULO, 2, 1)
+				.ShowTextAt(544, 27, Modulo1)
+				.ShowTextAt(560, 27, Modulo2)
 			ElseIf Len(MODULO) = 1 Then
-				AX1 = Mid(MODULO, 1, 1)
-				.ShowTextAt(560, 27, AX1)
+				Modulo1 = Mid(MODULO, 1, 1)
+				.ShowTextAt(560, 27, Modulo1)
 			End If
 
 			CoordY = 75

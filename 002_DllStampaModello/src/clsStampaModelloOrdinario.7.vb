@@ -17,8 +17,8 @@ Partial Public Class clsStampaModelloOrdinario
         Dim Riga As Integer
         Dim i As Short
 
-        Dim Modello1 As String
-        Dim Modello2 As String
+        Dim Modulo1 As String
+        Dim Modulo2 As String
 
         OBJpdf = New PDFCreatorPilotLib.PDFDocument4
         OBJpdf.SetLicenseData("LICENSEE_NAME", "LICENSE_KEY")
@@ -29,8 +29,8 @@ Partial Public Class clsStampaModelloOrdinario
         BD = OBJpdf.AddFont("Lucida Console", 0, 0, 0, 0, 1)
         OBJpdf.UseFont(BD, 8)
 
-        Modello1 = ""
-        Modello2 = ""
+        Modulo1 = ""
+        Modulo2 = ""
 
         OBJpdf.ShowTextAt(128, 27, CF)
 
@@ -38,14 +38,14 @@ Partial Public Class clsStampaModelloOrdinario
         ' at 560. A single character goes in the right box, so "7" lands at 560. An empty or
         ' longer MODULO prints nothing.
         If Len(MODULO) = 2 Then
-            Modello1 = Mid$(MODULO, 1, 1)
-            Modello2 = Mid$(MODULO, 2, 1)
-            OBJpdf.ShowTextAt(544, 27, Modello1)
-            OBJpdf.ShowTextAt(560, 27, Modello2)
+            Modulo1 = Mid$(MODULO, 1, 1)
+            Modulo2 = Mid$(MODULO, 2, 1)
+            OBJpdf.ShowTextAt(544, 27, Modulo1)
+            OBJpdf.ShowTextAt(560, 27, Modulo2)
 
         ElseIf Len(MODULO) = 1 Then
-            Modello1 = Mid$(MODULO, 1, 1)
-            OBJpdf.ShowTextAt(560, 27, Modello1)
+            Modulo1 = Mid$(MODULO, 1, 1)
+            OBJpdf.ShowTextAt(560, 27, Modulo1)
 
         End If
 
@@ -288,8 +288,8 @@ Partial Public Class clsStampaModelloOrdinario
         Dim OBJpdf As PDFCreatorPilotLib.PDFDocument4
         Dim Riga As Integer
 
-        Dim Modello1 As String
-        Dim Modello2 As String
+        Dim Modulo1 As String
+        Dim Modulo2 As String
 
         OBJpdf = New PDFCreatorPilotLib.PDFDocument4
         OBJpdf.SetLicenseData("LICENSEE_NAME", "LICENSE_KEY")
@@ -298,20 +298,20 @@ Partial Public Class clsStampaModelloOrdinario
         BD = OBJpdf.AddFont("Lucida Console", 0, 0, 0, 0, 1)
         OBJpdf.UseFont(BD, 8)
 
-        Modello1 = ""
-        Modello2 = ""
+        Modulo1 = ""
+        Modulo2 = ""
 
         OBJpdf.ShowTextAt(128, 27, CF)
 
         If Len(MODULO) = 2 Then
-            Modello1 = Mid$(MODULO, 1, 1)
-            Modello2 = Mid$(MODULO, 2, 1)
-            OBJpdf.ShowTextAt(544, 27, Modello1)
-            OBJpdf.ShowTextAt(560, 27, Modello2)
+            Modulo1 = Mid$(MODULO, 1, 1)
+            Modulo2 = Mid$(MODULO, 2, 1)
+            OBJpdf.ShowTextAt(544, 27, Modulo1)
+            OBJpdf.ShowTextAt(560, 27, Modulo2)
 
         ElseIf Len(MODULO) = 1 Then
-            Modello1 = Mid$(MODULO, 1, 1)
-            OBJpdf.ShowTextAt(560, 27, Modello1)
+            Modulo1 = Mid$(MODULO, 1, 1)
+            OBJpdf.ShowTextAt(560, 27, Modulo1)
 
         End If
 

@@ -12,8 +12,8 @@ Partial Public Class clsStampaModelloOrdinario
         Dim objPDF As New PDFCreatorPilotLib.PDFDocument4
         Dim intFontID As Integer
         Dim intContaMODULO As Short
-        Dim PrimoMOD As String = ""
-        Dim SecondoMOD As String = ""
+        Dim Modulo1 As String = ""
+        Dim Modulo2 As String = ""
         Dim RigaY As Integer = 0
 
         objPDF.SetLicenseData("<LICENSE_NAME>", "<LICENSE_KEY>")
@@ -31,13 +31,13 @@ Partial Public Class clsStampaModelloOrdinario
         ' A two-character form number fills both boxes. A single character goes in the right-hand
         ' box, so it sits where the units digit would. Any other length leaves both boxes empty.
         If Len(MODULO) = 2 Then
-            PrimoMOD = Mid(MODULO, 1, 1)
-            SecondoMOD = Mid(MODULO, 2, 1)
-            objPDF.ShowTextAt(544, 27, PrimoMOD)
-            objPDF.ShowTextAt(560, 27, SecondoMOD)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            objPDF.ShowTextAt(544, 27, Modulo1)
+            objPDF.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            PrimoMOD = Mid(MODULO, 1, 1)
-            objPDF.ShowTextAt(560, 27, PrimoMOD)
+            Modulo1 = Mid(MODULO, 1, 1)
+            objPDF.ShowTextAt(560, 27, Modulo1)
         End If
 
         '*********************************************************************

@@ -9,11 +9,11 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio2(Dato() As String, PROGRESSIVO As String, MODULO As String, CF As String)
         Dim Documento As New PDFCreatorPilotLib.PDFDocument4
         Dim idfont As Integer
-        Dim L1 As String
-        Dim L2 As String
+        Dim Modulo1 As String
+        Dim Modulo2 As String
 
-        L1 = ""
-        L2 = ""
+        Modulo1 = ""
+        Modulo2 = ""
 
         Documento.SetLicenseData("ZallaFen", "XXXXX-XXXXX-XXXXX-XXXXX")
         ' Opens page 2's template: a folder "Modelli" gives "Modelli\2.pdf". Every ShowTextAt
@@ -28,15 +28,15 @@ Partial Public Class clsStampaModelloSintetico
         ' The module number fills two one-digit boxes. "12" puts "1" at 544 and "2" at 560. A
         ' single digit goes in the right-hand box only. Empty or longer values print nothing.
         If Len(MODULO) = 2 Then
-            L1 = Mid(MODULO, 1, 1)
-            L2 = Mid(MODULO, 2, 1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
 
-            Documento.ShowTextAt(544, 27, L1)
-            Call Documento.ShowTextAt(560, 27, L2)
+            Documento.ShowTextAt(544, 27, Modulo1)
+            Call Documento.ShowTextAt(560, 27, Modulo2)
         Else
             If Len(MODULO) = 1 Then
-                L1 = Mid(MODULO, 1, 1)
-                Call Documento.ShowTextAt(560, 27, L1)
+                Modulo1 = Mid(MODULO, 1, 1)
+                Call Documento.ShowTextAt(560, 27, Modulo1)
             End If
         End If
 

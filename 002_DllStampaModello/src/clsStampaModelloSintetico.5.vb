@@ -8,14 +8,14 @@ Partial Public Class clsStampaModelloSintetico
     ''' </summary>
     Public Sub CreaFoglio3(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
         Dim RIGA As Integer
-        Dim RATE_ACCOP As String
+        Dim Modulo1 As String
 
         Dim objPdf As PDFDocument4
         Dim newFontIdx As Integer
 
-        Dim PG As String
+        Dim Modulo2 As String
 
-        PG = ""
+        Modulo2 = ""
 
         objPdf = New PDFDocument4
         RIGA = 0
@@ -35,14 +35,14 @@ Partial Public Class clsStampaModelloSintetico
         '1) SITUAZIONE PRIMARIO
         '************************************
         If Len(MODULO) = 2 Then
-            RATE_ACCOP = Mid(MODULO, 1, 1)
-            PG = Mid(MODULO, 2, 1)
-            objPdf.ShowTextAt(544, 27, RATE_ACCOP)
-            objPdf.ShowTextAt(560, 27, PG)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            objPdf.ShowTextAt(544, 27, Modulo1)
+            objPdf.ShowTextAt(560, 27, Modulo2)
 
         ElseIf Len(MODULO) = 1 Then
-            RATE_ACCOP = Mid(MODULO, 1, 1)
-            objPdf.ShowTextAt(560, 27, RATE_ACCOP)
+            Modulo1 = Mid(MODULO, 1, 1)
+            objPdf.ShowTextAt(560, 27, Modulo1)
 
         End If
 

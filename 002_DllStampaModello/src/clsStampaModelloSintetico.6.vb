@@ -10,8 +10,8 @@ Partial Public Class clsStampaModelloSintetico
 
         Dim pdfDoc As PDFCreatorPilotLib.PDFDocument4
         Dim valfont As Integer
-        Dim MODULOA As String = ""
-        Dim MODULOB As String = ""
+        Dim Modulo1 As String = ""
+        Dim Modulo2 As String = ""
 
         pdfDoc = New PDFCreatorPilotLib.PDFDocument4
         ' The handler is set only after the document object is created, so a failure in the
@@ -35,19 +35,19 @@ Partial Public Class clsStampaModelloSintetico
         ' nothing.
         If Len(MODULO) = 2 Then
 
-            MODULOA = Mid(MODULO, 1, 1)
-            MODULOB = Mid(MODULO, 2, 1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
 
-            pdfDoc.ShowTextAt(544, 27, MODULOA)
-            pdfDoc.ShowTextAt(560, 27, MODULOB)
+            pdfDoc.ShowTextAt(544, 27, Modulo1)
+            pdfDoc.ShowTextAt(560, 27, Modulo2)
 
         Else
 
             If Len(MODULO) = 1 Then
 
-                MODULOA = Mid(MODULO, 1, 1)
+                Modulo1 = Mid(MODULO, 1, 1)
 
-                pdfDoc.ShowTextAt(560, 27, MODULOA)
+                pdfDoc.ShowTextAt(560, 27, Modulo1)
 
             End If
 

@@ -8,11 +8,11 @@ Partial Public Class clsStampaModelloSintetico
         Dim Fs As New PDFCreatorPilotLib.PDFDocument4
         Dim Font As Integer
         Dim k As Short
-        Dim Mod1, Mod2 As String
+        Dim Modulo1, Modulo2 As String
         Dim i As Integer
 
-        Mod1 = ""
-        Mod2 = ""
+        Modulo1 = ""
+        Modulo2 = ""
 
         Fs.SetLicenseData("Licenziatario Esempio", "LICENSE_KEY")
         ' PathModelli must already hold the template folder, with no trailing backslash, because
@@ -26,13 +26,13 @@ Partial Public Class clsStampaModelloSintetico
         ' A one-character module number goes in the right-hand box only. A two-character one is
         ' split across both boxes, and any other length prints nothing.
         If Len(MODULO) = 2 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            Mod2 = Mid(MODULO, 2, 1)
-            Fs.ShowTextAt(544, 27, Mod1)
-            Fs.ShowTextAt(560, 27, Mod2)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            Fs.ShowTextAt(544, 27, Modulo1)
+            Fs.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            Mod1 = Mid(MODULO, 1, 1)
-            Fs.ShowTextAt(560, 27, Mod1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Fs.ShowTextAt(560, 27, Modulo1)
         End If
 
         ' This pass must run before printing. It blanks zeros in the listed cells and turns the

@@ -10,11 +10,11 @@ Partial Public Class clsStampaModelloSintetico
         Dim pdfdoc As PDFCreatorPilotLib.PDFDocument4
         Dim n As Integer
         Dim ind2 As Short
-        Dim m1, m2 As String
+        Dim Modulo1, Modulo2 As String
 
         pdfdoc = New PDFCreatorPilotLib.PDFDocument4Class
-        m1 = ""
-        m2 = ""
+        Modulo1 = ""
+        Modulo2 = ""
 
         pdfdoc.SetLicenseData("Example Licensee", "YOUR-LICENSE-KEY")
 
@@ -32,13 +32,13 @@ Partial Public Class clsStampaModelloSintetico
         ' A two-character module number is split into two boxes. A single character goes in the
         ' right-hand box at x 560. Any other length prints nothing.
         If Len(MODULO) = 2 Then
-            m1 = Mid(MODULO, 1, 1)
-            m2 = Mid(MODULO, 2, 1)
-            pdfdoc.ShowTextAt(544, 27, m1)
-            pdfdoc.ShowTextAt(560, 27, m2)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            pdfdoc.ShowTextAt(544, 27, Modulo1)
+            pdfdoc.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            m1 = Mid(MODULO, 1, 1)
-            pdfdoc.ShowTextAt(560, 27, m1)
+            Modulo1 = Mid(MODULO, 1, 1)
+            pdfdoc.ShowTextAt(560, 27, Modulo1)
         End If
         'RIGO 1
         Dim RigoAttuale As Short = 76

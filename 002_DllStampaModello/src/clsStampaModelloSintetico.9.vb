@@ -11,12 +11,12 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio8(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
         Dim PDFDOC As PDFCreatorPilotLib.PDFDocument4
         Dim IndiceFont As Integer
-        Dim strCogn As String
-        Dim strNome As String
+        Dim Modulo1 As String
+        Dim Modulo2 As String
 
         PDFDOC = New PDFCreatorPilotLib.PDFDocument4Class
-        strCogn = ""
-        strNome = ""
+        Modulo1 = ""
+        Modulo2 = ""
 
         ' With no first field the sheet is neither filled nor saved. The document object is
         ' already created by this point but is never opened.
@@ -35,13 +35,13 @@ Partial Public Class clsStampaModelloSintetico
         ' A two-character module number fills both boxes. A single character goes in the right box
         ' only. Any other length prints nothing.
         If Len(MODULO) = 2 Then
-            strCogn = Mid(MODULO, 1, 1)
-            strNome = Mid(MODULO, 2, 1)
-            PDFDOC.ShowTextAt(544, 27, strCogn)
-            PDFDOC.ShowTextAt(560, 27, strNome)
+            Modulo1 = Mid(MODULO, 1, 1)
+            Modulo2 = Mid(MODULO, 2, 1)
+            PDFDOC.ShowTextAt(544, 27, Modulo1)
+            PDFDOC.ShowTextAt(560, 27, Modulo2)
         ElseIf Len(MODULO) = 1 Then
-            strCogn = Mid(MODULO, 1, 1)
-            PDFDOC.ShowTextAt(560, 27, strCogn)
+            Modulo1 = Mid(MODULO, 1, 1)
+            PDFDOC.ShowTextAt(560, 27, Modulo1)
         End If
 
 
@@ -200,12 +200,8 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio9(ByVal Dato() As String)
         Dim PDFDOC As PDFCreatorPilotLib.PDFDocument4
         Dim IndiceFont As Integer
-        Dim strCogn As String
-        Dim strNome As String
 
         PDFDOC = New PDFCreatorPilotLib.PDFDocument4Class
-        strCogn = ""
-        strNome = ""
 
         If Len(Dato(1)) = 0 Then Exit Sub
 
@@ -238,12 +234,8 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio10(ByVal CFSPEZZATO() As String)
         Dim PDFDOC As PDFCreatorPilotLib.PDFDocument4
         Dim IndiceFont As Integer
-        Dim strCogn As String
-        Dim strNome As String
 
         PDFDOC = New PDFCreatorPilotLib.PDFDocument4Class
-        strCogn = ""
-        strNome = ""
 
         PDFDOC.SetLicenseData("YOUR_LICENSE_NAME", "YOUR_LICENSE_KEY")
         PDFDOC.Open(PathModelli & "\10.pdf", "")
