@@ -155,12 +155,9 @@ CercaDati:
                 CreaFoglio13(TestoCampiH, "1", "1", "XXX")
                 SvuotaCampiTest(TestoCampiL, 1, TestoCampiL.Length)
                 CreaFoglio14(TestoCampiL, "1", "1", "XXX")
-                ' Test mode prints all 14 sheets with dummy values and returns without reading any
-                ' company data.
-                Base.Close()
-                Base = Nothing
-                Cursor.Current = Cursors.Default
-                Exit Function
+                ' Test mode prints all 14 sheets with dummy values and closes the database without
+                ' reading any company data.
+                GoTo ChiudiDataBase
             End If
         End If
 
@@ -916,9 +913,8 @@ LeggiFogli7:
                     Next
                     CreaFoglio8(TestoCampiG6, RsG.Fields("PROGRESSIVO").Value, RsG.Fields("MODULO").Value, RsD.Fields("CF").Value)
 
-                    ' These arrays are cleared here when a G2 row exists for this module.
-                    ' TestoCampiG7 is also cleared before G2 is read.
-                    SvuotaCampi(TestoCampiG7, 0, TestoCampiG7.Length)
+                    ' These arrays are cleared only when a G2 row exists for this module; TestoCampiG7
+                    ' is cleared before G2 is read.
                     SvuotaCampi(TestoCampiNumeri, 0, TestoCampiNumeri.Length)
                     SvuotaCampi(TestoTickDC13B, 0, TestoTickDC13B.Length)
                     SvuotaCampi(TestoTickDC42A, 0, TestoTickDC42A.Length)
@@ -1400,8 +1396,9 @@ LeggiFoglio14:
         'Chiude il database
         '*******************************
         '*******************************
+ChiudiDataBase:
         Base.Close()
-        ' The database is closed both after a full run and when the template check fails.
+        ' The database is closed after a full run, after the test print and when the template check fails.
         Base = Nothing
         '*******************************
         '*******************************

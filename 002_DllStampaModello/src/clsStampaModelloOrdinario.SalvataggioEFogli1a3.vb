@@ -132,10 +132,6 @@ L0:
         LsvItem.SubItems.Add(lsvSubItem)
         frmL.lstvLista.Items.Add(LsvItem)
 
-        ' Blocks until the saved file is visible on disk.
-        Do While System.IO.File.Exists(NomeFile) = False
-        Loop
-
         ' The one-second pause also makes the next page's timestamp name different from this one.
         Threading.Thread.Sleep(1000)
         Pagine = Pagine + 1
