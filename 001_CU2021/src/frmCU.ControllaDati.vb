@@ -321,7 +321,7 @@ Partial Public Class frmCU
         ' Both protocol fields are checked for every model type except "0".
         If TipoModello <> "0" Then
 
-            If txtPROTOCOLLO_SOST_ANN.Text = 0 Then
+            If Val(txtPROTOCOLLO_SOST_ANN.Text) = 0 Then
                 If MsgBox("Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                     tabCertificazione.TabPages.Item("tabPercipiente").Selected = True
                     txtPROTOCOLLO_SOST_ANN.Focus()
@@ -345,7 +345,7 @@ Partial Public Class frmCU
                 End If
             End If
 
-            If txtPROTOCOLLO.Text = 0 Then
+            If Val(txtPROTOCOLLO.Text) = 0 Then
                 If MsgBox("Campo protocollo non corretto. Previsti 6 numeri. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Controllo") = MsgBoxResult.No Then
                     tabCertificazione.TabPages.Item("tabPercipiente").Selected = True
                     txtPROTOCOLLO.Focus()

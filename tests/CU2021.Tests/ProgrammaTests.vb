@@ -94,6 +94,19 @@ Public Class ProgrammaTests
         StringAssert.StartsWith("Campo 1 - Codice fiscale formalmente errato", Utente.Messaggi(1))
         StringAssert.StartsWith("Campo 1 - Codice fiscale formalmente errato", Utente.Messaggi(2))
         Assert.AreEqual(True, Db.Leggi("SELECT DatoAnomalo FROM D WHERE CF = '00743110158'"))
+
+        Utente.Messaggi.Clear()
+        MySettings.Default("TipoModello") = "1"
+        Scheda(Sub(f)
+                   Anagrafica(f)
+                   f.txtPROTOCOLLO_SOST_ANN.Text = ""
+                   Utente.Risposte.Enqueue(DialogResult.No)
+                   f.cmdOK.PerformClick()
+                   Assert.IsTrue(f.Visible)
+                   Annulla(f)
+               End Sub)
+        Assert.AreEqual("Campo protocollo telematico non corretto. Previsti 17 numeri. Continuare?", Utente.Messaggi(0))
+        Assert.AreEqual("", ZallaFenGestioneErrore.UltimoErrore)
     End Sub
 
     <Test>
