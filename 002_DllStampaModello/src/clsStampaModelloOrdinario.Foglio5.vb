@@ -21,7 +21,7 @@ Partial Public Class clsStampaModelloOrdinario
         NuovoDocumento.Open(PathModelli & "\5.pdf", "")
         ' Lucida Console is monospaced, so strings padded by FormattaADestra line up on their
         ' right edge inside each box. A proportional font would break that alignment.
-        font_f3 = NuovoDocumento.AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.fcDefault)
+        font_f3 = NuovoDocumento.AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.DEFAULT_CHARSET)
         Modulo1 = ""
         Modulo2 = ""
         ' Size 8 stays in effect for every ShowTextAt below. Changing it changes how many padded

@@ -24,7 +24,7 @@ Partial Public Class clsStampaModelloOrdinario
 		With THIS_PDF
 			.SetLicenseData("LICENSE_NAME", "LICENSE_KEY")
 			.Open(PathModelli & "\6.pdf", "")
-			NP = .AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.charsetDEFAULT_CHARSET)
+			NP = .AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.DEFAULT_CHARSET)
 			.UseFont(NP, 8)
 
 			.ShowTextAt(128, 27, CF)

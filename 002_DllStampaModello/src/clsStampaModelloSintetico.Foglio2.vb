@@ -21,7 +21,7 @@ Partial Public Class clsStampaModelloSintetico
         Documento.Open(PathModelli & "\2.pdf", "")
         ' A fixed-width font keeps every padded string the same width per character, so padded
         ' values in a column end at the same right edge.
-        idfont = Documento.AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.fcDefault)
+        idfont = Documento.AddFont("Lucida Console", False, False, False, False, PDFCreatorPilotLib.fontCharset.DEFAULT_CHARSET)
         Documento.UseFont(idfont, 8)
 
         Call Documento.ShowTextAt(128, 27, CF)

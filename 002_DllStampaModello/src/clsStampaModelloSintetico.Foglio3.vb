@@ -26,7 +26,7 @@ Partial Public Class clsStampaModelloSintetico
         ' Lucida Console is monospaced, so right-aligned values line up in their boxes only
         ' because every character has the same width. A proportional font would shift the digits
         ' off the printed cells.
-        newFontIdx = objPdf.AddFont("Lucida Console", False, False, False, False, fontCharset.fcDEFAULT_CHARSET)
+        newFontIdx = objPdf.AddFont("Lucida Console", False, False, False, False, fontCharset.DEFAULT_CHARSET)
         objPdf.UseFont(newFontIdx, 8)
 
         objPdf.ShowTextAt(128, 27, CF)

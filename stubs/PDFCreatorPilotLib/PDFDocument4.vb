@@ -8,9 +8,6 @@ Namespace PDFCreatorPilotLib
 
     Public Enum fontCharset
         DEFAULT_CHARSET = 1
-        fcDefault = 1
-        charsetDEFAULT_CHARSET = 1
-        fcDEFAULT_CHARSET = 1
     End Enum
 
     Public Enum eventCode
