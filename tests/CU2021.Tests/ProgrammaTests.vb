@@ -47,6 +47,8 @@ Public Class ProgrammaTests
                    f.chkQuadroG.Checked = True
                    f.txtDB001001.Value = 1234.56D
                    f.chkDB001010.Checked = True
+                   f.txtDC001053.Text = "01/2020"
+                   f.txtDC001054.Text = "12/2020"
                    f.chkQuadroH.Checked = True
                    f.txtAU001004.Value = 100D
                    f.chkQuadroL.Checked = True
@@ -68,6 +70,7 @@ Public Class ProgrammaTests
                    Assert.IsTrue(f.chkQuadroG.Checked And f.chkQuadroH.Checked And f.chkQuadroL.Checked)
                    Assert.AreEqual(1234.56D, f.txtDB001001.Value)
                    Assert.IsTrue(f.chkDB001010.Checked)
+                   Assert.AreEqual("01/2020 12/2020", f.txtDC001053.Text & " " & f.txtDC001054.Text)
                    Assert.AreEqual(100D, f.txtAU001004.Value)
                    Assert.AreEqual("MILANO", f.txtLB001006.Text)
                    Annulla(f)
